@@ -1,0 +1,26 @@
+Option Strict On
+Option Explicit On
+
+Imports Microsoft.LightSwitch
+Imports Microsoft.LightSwitch.Framework.Client
+Imports Microsoft.LightSwitch.Presentation
+Imports Microsoft.LightSwitch.RuntimeServer.ModelSerialization
+
+Partial Public Class EmployeesListDetail
+
+    #Region "Created methods"
+
+    ''' <summary>
+    ''' Creates a new instance of the <see cref="EmployeesListDetail"/> screen.
+    ''' </summary>
+    Public Shared Function CreateInstance() As EmployeesListDetail
+        Return New EmployeesListDetail()
+    End Function
+
+    #End Region
+
+    #Region "Designer generated code"
+
+    #End Region
+
+End Class
