@@ -157,6 +157,14 @@ Public NotInheritable Class CustomerDetail
             End Get
         End Property
         
+        '''<Summary>
+        ''' Loads the customer whose Id is the screen's CustomerId parameter.
+        '''</Summary>
+        Private Function CustomerQuery() As Global.Microsoft.LightSwitch.IDataServiceQueryable
+            Dim id As Integer = Me.Screen.CustomerId
+            Return Me.Screen.DataWorkspace.ApplicationData.Customers.Where(Function(c As Global.LightSwitchApplication.Customer) c.Id = id)
+        End Function
+        
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never),  _
          System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>  _
@@ -234,7 +242,7 @@ Public NotInheritable Class CustomerDetail
             End Sub
             
             Private Shared Function _Customer_CreateQuery(ByVal d As Global.LightSwitchApplication.CustomerDetail.DetailsClass, ByVal args() As Object) As Global.Microsoft.LightSwitch.IDataServiceQueryable
-                Return Nothing
+                Return d.CustomerQuery()
             End Function
             
             Private Shared Sub _Customer_OnValueChanged(ByVal s As Global.LightSwitchApplication.CustomerDetail)

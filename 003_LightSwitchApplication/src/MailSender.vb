@@ -18,9 +18,10 @@ Public Class MailSender
                 .AppendLine("Dear " + customer.ContactName)
                 .AppendLine("Following is the list of Your orders that we are going to ship soon:")
 
+                ' The orders passed in, or the customer's own orders when none are given.
                 ' The comparison is strictly later than today, so orders shipping today are left
                 ' out.
-                Dim result = From ord In customer.OrderHeaders
+                Dim result = From ord In If(orders, customer.OrderHeader)
                             Where ord.ShippedDate > Date.Today
                             Select ord
                 For Each ord In result
