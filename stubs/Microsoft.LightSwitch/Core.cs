@@ -137,6 +137,28 @@ namespace Microsoft.LightSwitch.Security
         void AddPermissions(params string[] permissionIds);
     }
 
+    /// <summary>Stand-in for the sign-in service: the user signed in to the running application.</summary>
+    public static class SignIn
+    {
+        static IUser user;
+
+        /// <summary>The signed-in user (the client's and the server's Application.User).</summary>
+        public static IUser User => user;
+
+        /// <summary>Signs in a user with the permissions granted to them.</summary>
+        public static IUser As(string name, IEnumerable<string> permissions) => user = new SignedInUser(name, permissions);
+
+        sealed class SignedInUser : IUser
+        {
+            readonly HashSet<string> granted;
+            public SignedInUser(string name, IEnumerable<string> permissions) { Name = name; granted = new HashSet<string>(permissions ?? new string[0]); }
+            public string Name { get; }
+            public bool HasPermission(string permissionId) { lock (granted) return granted.Contains(permissionId); }
+            public void AddPermissions(params string[] permissionIds) { lock (granted) granted.UnionWith(permissionIds); }
+            public override string ToString() => Name;
+        }
+    }
+
     public static class ApplicationPermissions
     {
         static ReadOnlyCollection<string> _all = new ReadOnlyCollection<string>(new List<string>());

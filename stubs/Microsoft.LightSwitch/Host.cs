@@ -105,6 +105,16 @@ namespace Microsoft.LightSwitch.Runtime
             catch (TargetInvocationException e) { throw e.InnerException; }
         }
 
+        /// <summary>Gives a store entity of a change its entity object in the data service, in the given state.</summary>
+        internal static EntityDetails Track(DataServiceDetails service, IEntityImplementation impl, Type entityType, EntityState state)
+        {
+            service.EnsureSets();
+            var entity = (IEntityObject)Wrap(entityType, impl, service.entitySets.First(s => s.EntityType == entityType));
+            var details = (EntityDetails)entity.Details;
+            details.state = state;
+            return details;
+        }
+
         static Type DetailsType(Type entityType)
         {
             for (var t = entityType; t != null; t = t.BaseType)

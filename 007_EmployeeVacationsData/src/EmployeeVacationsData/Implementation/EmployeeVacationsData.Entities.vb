@@ -28,7 +28,7 @@ Public Class UserInformationList
     ''' entity as modified. It is still serialized as a data member.
     ''' </summary>
     <DataMemberAttribute()>  _
-    Public Property ETag() As String
+    Public Property ETag() As String Implements Global.Microsoft.LightSwitch.Internal.IAstoriaEntityImplementation.ETag
     
     ''' <summary>
     ''' These explicit implementations pass straight through to the public properties, so the

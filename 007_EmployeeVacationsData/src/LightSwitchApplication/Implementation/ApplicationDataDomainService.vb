@@ -12,7 +12,7 @@ Namespace LightSwitchApplication.Implementation
     <Global.System.CodeDom.Compiler.GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Public Class ApplicationDataDomainService
-        Inherits Microsoft.LightSwitch.ServerGenerated.Implementation.DomainService(Of ApplicationData.Implementation.ApplicationDataObjectContext)
+        Inherits Microsoft.LightSwitch.ServerGenerated.Implementation.DomainService(Of Global.ApplicationData.Implementation.ApplicationDataObjectContext)
 
         ''' <summary>
         ''' The class constructor.
@@ -28,7 +28,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The Customer entity to insert.
         ''' </param>
-        Public Sub InsertCustomer(ByVal entity As ApplicationData.Implementation.Customer)
+        Public Sub InsertCustomer(ByVal entity As Global.ApplicationData.Implementation.Customer)
             ' An entity the context already tracks, for example as Unchanged or Modified, is
             ' switched to Added in place. AddObject is used only for a detached entity, so the
             ' same instance is never added to the context twice.
@@ -45,7 +45,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="currentEntity">
         ''' The Customer entity to update.
         ''' </param>
-        Public Sub UpdateCustomer(ByVal currentEntity As ApplicationData.Implementation.Customer)
+        Public Sub UpdateCustomer(ByVal currentEntity As Global.ApplicationData.Implementation.Customer)
             ' GetOriginal supplies the values the client last read, and AttachAsModified compares
             ' them with currentEntity to decide which properties count as changed. The current
             ' entity goes first and the original second; swapping them would record the edit
@@ -59,7 +59,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The Customer entity to delete.
         ''' </param>
-        Public Sub DeleteCustomer(ByVal entity As ApplicationData.Implementation.Customer)
+        Public Sub DeleteCustomer(ByVal entity As Global.ApplicationData.Implementation.Customer)
             ' Entity Framework can only delete an entity it tracks. A detached entity sent by the
             ' client is therefore attached first, as unchanged, and then marked for deletion.
             ' Calling DeleteEntity before the attach would fail for such an entity.
@@ -76,7 +76,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The Invoice entity to insert.
         ''' </param>
-        Public Sub InsertInvoice(ByVal entity As ApplicationData.Implementation.Invoice)
+        Public Sub InsertInvoice(ByVal entity As Global.ApplicationData.Implementation.Invoice)
             ' Follows the same rule as InsertCustomer: a tracked invoice is moved to Added, and
             ' only a detached one goes through AddObject.
             If (entity.EntityState <> EntityState.Detached) Then
@@ -92,7 +92,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="currentEntity">
         ''' The Invoice entity to update.
         ''' </param>
-        Public Sub UpdateInvoice(ByVal currentEntity As ApplicationData.Implementation.Invoice)
+        Public Sub UpdateInvoice(ByVal currentEntity As Global.ApplicationData.Implementation.Invoice)
             ' Follows the same order as UpdateCustomer: current entity first, then the original
             ' values from the change set.
             Me.ObjectContext.Invoices.AttachAsModified(currentEntity, Me.ChangeSet.GetOriginal(currentEntity))
@@ -104,7 +104,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The Invoice entity to delete.
         ''' </param>
-        Public Sub DeleteInvoice(ByVal entity As ApplicationData.Implementation.Invoice)
+        Public Sub DeleteInvoice(ByVal entity As Global.ApplicationData.Implementation.Invoice)
             ' Attaches before deleting, as in DeleteCustomer.
             If (entity.EntityState = EntityState.Detached) Then
                 Me.ObjectContext.Invoices.Attach(entity)
@@ -119,7 +119,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The OrderDetail entity to insert.
         ''' </param>
-        Public Sub InsertOrderDetail(ByVal entity As ApplicationData.Implementation.OrderDetail)
+        Public Sub InsertOrderDetail(ByVal entity As Global.ApplicationData.Implementation.OrderDetail)
             ' Follows the same rule as InsertCustomer for order lines.
             If (entity.EntityState <> EntityState.Detached) Then
                 Me.ObjectContext.ObjectStateManager.ChangeObjectState(entity, EntityState.Added)
@@ -134,7 +134,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="currentEntity">
         ''' The OrderDetail entity to update.
         ''' </param>
-        Public Sub UpdateOrderDetail(ByVal currentEntity As ApplicationData.Implementation.OrderDetail)
+        Public Sub UpdateOrderDetail(ByVal currentEntity As Global.ApplicationData.Implementation.OrderDetail)
             ' Follows the same argument order as UpdateCustomer.
             Me.ObjectContext.OrderDetails.AttachAsModified(currentEntity, Me.ChangeSet.GetOriginal(currentEntity))
         End Sub
@@ -145,7 +145,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The OrderDetail entity to delete.
         ''' </param>
-        Public Sub DeleteOrderDetail(ByVal entity As ApplicationData.Implementation.OrderDetail)
+        Public Sub DeleteOrderDetail(ByVal entity As Global.ApplicationData.Implementation.OrderDetail)
             ' Attaches before deleting, as in DeleteCustomer.
             If (entity.EntityState = EntityState.Detached) Then
                 Me.ObjectContext.OrderDetails.Attach(entity)
@@ -160,7 +160,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The OrderHeader entity to insert.
         ''' </param>
-        Public Sub InsertOrderHeader(ByVal entity As ApplicationData.Implementation.OrderHeader)
+        Public Sub InsertOrderHeader(ByVal entity As Global.ApplicationData.Implementation.OrderHeader)
             ' Follows the same rule as InsertCustomer for order headers.
             If (entity.EntityState <> EntityState.Detached) Then
                 Me.ObjectContext.ObjectStateManager.ChangeObjectState(entity, EntityState.Added)
@@ -175,7 +175,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="currentEntity">
         ''' The OrderHeader entity to update.
         ''' </param>
-        Public Sub UpdateOrderHeader(ByVal currentEntity As ApplicationData.Implementation.OrderHeader)
+        Public Sub UpdateOrderHeader(ByVal currentEntity As Global.ApplicationData.Implementation.OrderHeader)
             ' Follows the same argument order as UpdateCustomer.
             Me.ObjectContext.OrderHeaders.AttachAsModified(currentEntity, Me.ChangeSet.GetOriginal(currentEntity))
         End Sub
@@ -186,7 +186,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The OrderHeader entity to delete.
         ''' </param>
-        Public Sub DeleteOrderHeader(ByVal entity As ApplicationData.Implementation.OrderHeader)
+        Public Sub DeleteOrderHeader(ByVal entity As Global.ApplicationData.Implementation.OrderHeader)
             ' Attaches before deleting, as in DeleteCustomer.
             If (entity.EntityState = EntityState.Detached) Then
                 Me.ObjectContext.OrderHeaders.Attach(entity)
@@ -201,7 +201,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The Product entity to insert.
         ''' </param>
-        Public Sub InsertProduct(ByVal entity As ApplicationData.Implementation.Product)
+        Public Sub InsertProduct(ByVal entity As Global.ApplicationData.Implementation.Product)
             ' Follows the same rule as InsertCustomer for products.
             If (entity.EntityState <> EntityState.Detached) Then
                 Me.ObjectContext.ObjectStateManager.ChangeObjectState(entity, EntityState.Added)
@@ -216,7 +216,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="currentEntity">
         ''' The Product entity to update.
         ''' </param>
-        Public Sub UpdateProduct(ByVal currentEntity As ApplicationData.Implementation.Product)
+        Public Sub UpdateProduct(ByVal currentEntity As Global.ApplicationData.Implementation.Product)
             ' Follows the same argument order as UpdateCustomer.
             Me.ObjectContext.Products.AttachAsModified(currentEntity, Me.ChangeSet.GetOriginal(currentEntity))
         End Sub
@@ -227,7 +227,7 @@ Namespace LightSwitchApplication.Implementation
         ''' <param name="entity">
         ''' The Product entity to delete.
         ''' </param>
-        Public Sub DeleteProduct(ByVal entity As ApplicationData.Implementation.Product)
+        Public Sub DeleteProduct(ByVal entity As Global.ApplicationData.Implementation.Product)
             ' Attaches before deleting, as in DeleteCustomer.
             If (entity.EntityState = EntityState.Detached) Then
                 Me.ObjectContext.Products.Attach(entity)
@@ -241,13 +241,13 @@ Namespace LightSwitchApplication.Implementation
         Public Function Customers_Single(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.Customer)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Customer)
 
             ' The string must equal the query name the base class looks up. Renaming this method
             ' without changing the string, or the reverse, breaks the lookup. frameworkOperators
             ' carries the caller's filter and sort operators. Id is passed on unchanged, so a null
             ' Id reaches the query as null.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Customer)("Customers_Single", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Customer)("Customers_Single", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -256,12 +256,12 @@ Namespace LightSwitchApplication.Implementation
         Public Function Customers_SingleOrDefault(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.Customer)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Customer)
 
             ' Differs from Customers_Single only in the query name passed. Both return an
             ' IQueryable, so this method does not decide whether no match or several matches is an
             ' error.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Customer)("Customers_SingleOrDefault", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Customer)("Customers_SingleOrDefault", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -269,11 +269,11 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function Customers_All(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.Customer)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Customer)
 
             ' Takes no key argument, so every customer is returned, limited only by
             ' frameworkOperators.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Customer)("Customers_All", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Customer)("Customers_All", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -282,10 +282,10 @@ Namespace LightSwitchApplication.Implementation
         Public Function Invoices_Single(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.Invoice)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Invoice)
 
             ' Like Customers_Single, the name string and the Id are forwarded as they are.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Invoice)("Invoices_Single", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Invoice)("Invoices_Single", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -294,9 +294,9 @@ Namespace LightSwitchApplication.Implementation
         Public Function Invoices_SingleOrDefault(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.Invoice)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Invoice)
 
-            Return Me.GetQuery(Of ApplicationData.Implementation.Invoice)("Invoices_SingleOrDefault", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Invoice)("Invoices_SingleOrDefault", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -304,10 +304,10 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function Invoices_All(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.Invoice)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Invoice)
 
             ' Returns all invoices, limited only by frameworkOperators.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Invoice)("Invoices_All", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Invoice)("Invoices_All", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -316,10 +316,10 @@ Namespace LightSwitchApplication.Implementation
         Public Function OrderDetails_Single(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.OrderDetail)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderDetail)
 
             ' Like Customers_Single, the name string and the Id are forwarded as they are.
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderDetail)("OrderDetails_Single", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderDetail)("OrderDetails_Single", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -328,9 +328,9 @@ Namespace LightSwitchApplication.Implementation
         Public Function OrderDetails_SingleOrDefault(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.OrderDetail)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderDetail)
 
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderDetail)("OrderDetails_SingleOrDefault", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderDetail)("OrderDetails_SingleOrDefault", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -338,9 +338,9 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function OrderDetails_All(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.OrderDetail)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderDetail)
 
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderDetail)("OrderDetails_All", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderDetail)("OrderDetails_All", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -349,10 +349,10 @@ Namespace LightSwitchApplication.Implementation
         Public Function OrderHeaders_Single(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.OrderHeader)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderHeader)
 
             ' Like Customers_Single, the name string and the Id are forwarded as they are.
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderHeader)("OrderHeaders_Single", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderHeader)("OrderHeaders_Single", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -361,9 +361,9 @@ Namespace LightSwitchApplication.Implementation
         Public Function OrderHeaders_SingleOrDefault(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.OrderHeader)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderHeader)
 
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderHeader)("OrderHeaders_SingleOrDefault", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderHeader)("OrderHeaders_SingleOrDefault", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -371,9 +371,9 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function OrderHeaders_All(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.OrderHeader)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderHeader)
 
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderHeader)("OrderHeaders_All", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderHeader)("OrderHeaders_All", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -382,10 +382,10 @@ Namespace LightSwitchApplication.Implementation
         Public Function Products_Single(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.Product)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Product)
 
             ' Like Customers_Single, the name string and the Id are forwarded as they are.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Product)("Products_Single", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Product)("Products_Single", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -394,9 +394,9 @@ Namespace LightSwitchApplication.Implementation
         Public Function Products_SingleOrDefault(
                     frameworkOperators As String,
                     Id As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.Product)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Product)
 
-            Return Me.GetQuery(Of ApplicationData.Implementation.Product)("Products_SingleOrDefault", frameworkOperators, Id)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Product)("Products_SingleOrDefault", frameworkOperators, Id)
         End Function
 
         ''' <summary>
@@ -404,9 +404,9 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function Products_All(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.Product)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Product)
 
-            Return Me.GetQuery(Of ApplicationData.Implementation.Product)("Products_All", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Product)("Products_All", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -414,11 +414,11 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function OrdersFromTheUnitedStatesQuery(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.OrderHeader)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderHeader)
 
             ' Takes no parameter besides frameworkOperators. The filter that picks these orders is
             ' not in this class; only the name passed here selects it.
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderHeader)("OrdersFromTheUnitedStatesQuery", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderHeader)("OrdersFromTheUnitedStatesQuery", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -426,11 +426,11 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function ShipCitiesDifferentThanCustomerCity(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.OrderHeader)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderHeader)
 
             ' Like OrdersFromTheUnitedStatesQuery, the comparison of cities is not done in this
             ' method.
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderHeader)("ShipCitiesDifferentThanCustomerCity", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderHeader)("ShipCitiesDifferentThanCustomerCity", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -438,11 +438,11 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function DiscountedOrderDetails(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.OrderDetail)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderDetail)
 
             ' Which lines count as discounted is not decided in this class; the name passed here
             ' selects the query.
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderDetail)("DiscountedOrderDetails", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderDetail)("DiscountedOrderDetails", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -451,11 +451,11 @@ Namespace LightSwitchApplication.Implementation
         Public Function OrdersByCustomerIdQuery(
                     frameworkOperators As String,
                     CustomerId As System.Nullable(Of Global.System.Int32)
-                ) As IQueryable(Of ApplicationData.Implementation.OrderHeader)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.OrderHeader)
 
             ' CustomerId is nullable and forwarded without a check. A null value therefore goes to
             ' the query as null, and no exception is raised here.
-            Return Me.GetQuery(Of ApplicationData.Implementation.OrderHeader)("OrdersByCustomerIdQuery", frameworkOperators, CustomerId)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.OrderHeader)("OrdersByCustomerIdQuery", frameworkOperators, CustomerId)
         End Function
 
         ''' <summary>
@@ -463,10 +463,10 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function MostActiveCustomers(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.Customer)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Customer)
 
             ' How customers are ranked as most active is not computed in this class.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Customer)("MostActiveCustomers", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Customer)("MostActiveCustomers", frameworkOperators)
         End Function
 
         ''' <summary>
@@ -474,11 +474,11 @@ Namespace LightSwitchApplication.Implementation
         ''' </summary>
         Public Function SortedCustomersQuery(
                     frameworkOperators As String
-                ) As IQueryable(Of ApplicationData.Implementation.Customer)
+                ) As IQueryable(Of Global.ApplicationData.Implementation.Customer)
 
             ' The sort order comes from the named query, and frameworkOperators may add further
             ' sorting on top of it.
-            Return Me.GetQuery(Of ApplicationData.Implementation.Customer)("SortedCustomersQuery", frameworkOperators)
+            Return Me.GetQuery(Of Global.ApplicationData.Implementation.Customer)("SortedCustomersQuery", frameworkOperators)
         End Function
 
         ''' <summary>

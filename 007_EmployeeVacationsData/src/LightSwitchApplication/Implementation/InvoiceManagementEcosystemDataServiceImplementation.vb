@@ -64,7 +64,7 @@ Namespace LightSwitchApplication.Implementation
         ''' Creates and returns an implementation of the generic entity class as specified by
         ''' the type argument.
         ''' </summary>
-        Protected Overrides Function CreateEntityImplementation(Of T As {Class, Microsoft.LightSwitch.IEntityObject})() As Microsoft.LightSwitch.Internal.IEntityImplementation
+        Protected Overrides Function CreateEntityImplementation(Of T As Class)() As Microsoft.LightSwitch.Internal.IEntityImplementation
             ' Only Shipper has an implementation here; every other type gets Nothing.
             If GetType(T).Equals(GetType(Shipper)) Then
                 Return New Global.InvoiceManagementEcosystemData.Implementation.Shipper()

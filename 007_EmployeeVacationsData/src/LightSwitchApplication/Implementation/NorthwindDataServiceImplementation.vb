@@ -64,7 +64,7 @@ Namespace LightSwitchApplication.Implementation
         ''' Creates and returns an implementation of the generic entity class as specified by
         ''' the type argument.
         ''' </summary>
-        Protected Overrides Function CreateEntityImplementation(Of T As {Class, Microsoft.LightSwitch.IEntityObject})() As Microsoft.LightSwitch.Internal.IEntityImplementation
+        Protected Overrides Function CreateEntityImplementation(Of T As Class)() As Microsoft.LightSwitch.Internal.IEntityImplementation
             ' Only Employee has an implementation; all other types get Nothing.
             If GetType(T).Equals(GetType(Employee)) Then
                 Return New Global.NorthwindData.Implementation.Employee()
