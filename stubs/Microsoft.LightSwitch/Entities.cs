@@ -640,7 +640,6 @@ namespace Microsoft.LightSwitch.Details.Framework
             get => Runtime.Host.VirtualReference<TValue>(details, entry.Name);
             set
             {
-                details.BeforeChange(entry.Name, Value);
                 Runtime.Host.SetVirtualReference(details, entry.Name, value);
                 details.AfterChange(entry.Name);
             }

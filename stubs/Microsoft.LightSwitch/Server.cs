@@ -239,16 +239,44 @@ namespace Microsoft.LightSwitch.Details.Framework.Server
 
 namespace Microsoft.LightSwitch.Runtime
 {
-    /// <summary>Relationships across data sources, as the application's model declares them.</summary>
+    /// <summary>Relationships across data sources, as the application's model declares them: the
+    /// dependent's key property holds the principal's key property.</summary>
     internal static class VirtualRelationships
     {
+        static Model.VirtualRelationship Find(System.Func<Model.VirtualRelationship, bool> match)
+            => Model.ApplicationDefinition.Current?.Relationships.FirstOrDefault(match)
+               ?? throw new NotSupportedException("The application's model declares no such relationship.");
+
+        static object Get(object entity, string property) => entity.GetType().GetProperty(property).GetValue(entity);
+
+        /// <summary>The entities of type T in the entity's DataWorkspace: stored, and added there since.</summary>
+        static IEnumerable<T> All<T>(EntityDetails d) where T : class, IEntityObject
+        {
+            var workspace = d.EntitySetDetails?.DataService.Details.DataWorkspace;
+            var set = workspace == null ? null : Host.SetIn<T>(workspace);
+            if (set == null) return Enumerable.Empty<T>();
+            var added = ((Framework.IEntitySetInternal)set).Tracked.Where(t => t.EntityState == EntityState.Added).Select(t => (T)t.Entity);
+            return set.Execute().Concat(added).Where(e => e.Details.EntityState != EntityState.Deleted).ToList();
+        }
+
         internal static IEnumerable<T> Collection<T>(EntityDetails d, string navigation) where T : class, IEntityObject
-            => throw new NotSupportedException("The model declares no relationship for " + navigation + ".");
+        {
+            var r = Find(x => x.Principal == d.Entity.GetType().Name && x.PrincipalNavigation == navigation);
+            var key = Get(d.Entity, r.PrincipalKey);
+            return key == null ? Enumerable.Empty<T>() : All<T>(d).Where(e => Equals(Get(e, r.DependentKey), key)).ToList();
+        }
 
         internal static T Reference<T>(EntityDetails d, string navigation) where T : class, IEntityObject
-            => throw new NotSupportedException("The model declares no relationship for " + navigation + ".");
+        {
+            var r = Find(x => x.Dependent == d.Entity.GetType().Name && x.DependentNavigation == navigation);
+            var key = Get(d.Entity, r.DependentKey);
+            return key == null ? null : All<T>(d).FirstOrDefault(e => Equals(Get(e, r.PrincipalKey), key));
+        }
 
         internal static void SetReference(EntityDetails d, string navigation, IEntityObject value)
-            => throw new NotSupportedException("The model declares no relationship for " + navigation + ".");
+        {
+            var r = Find(x => x.Dependent == d.Entity.GetType().Name && x.DependentNavigation == navigation);
+            d.Entity.GetType().GetProperty(r.DependentKey).SetValue(d.Entity, value == null ? null : Get(value, r.PrincipalKey));
+        }
     }
 }
