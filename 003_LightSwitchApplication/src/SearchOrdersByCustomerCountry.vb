@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Opens only when the user holds both Can_View_Orders and Can_View_Customers.
 ''' </summary>
-Public Class SearchOrdersByCustomerCountry
+Partial Public Class SearchOrdersByCustomerCountry
 
 End Class

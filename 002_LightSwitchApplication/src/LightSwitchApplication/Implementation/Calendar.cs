@@ -85,221 +85,221 @@ namespace LightSwitchApplication.Implementation
 		#endregion
 		#region Title Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public string get_Title()
+		public string Title
 		{
-			return this._Title;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_Title(string value)
-		{
-			if ((object.Equals(this._Title, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("Title");
-				this.ValidateProperty("Title", value);
-				this._Title = value;
-				this.RaiseDataMemberChanged("Title");
+				return this._Title;
+			}
+			set
+			{
+				if ((object.Equals(this._Title, value) == false))
+				{
+					this.RaiseDataMemberChanging("Title");
+					this.ValidateProperty("Title", value);
+					this._Title = value;
+					this.RaiseDataMemberChanged("Title");
+				}
 			}
 		}
 		#endregion
 		#region Location Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public string get_Location()
+		public string Location
 		{
-			return this._Location;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_Location(string value)
-		{
-			if ((object.Equals(this._Location, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("Location");
-				this.ValidateProperty("Location", value);
-				this._Location = value;
-				this.RaiseDataMemberChanged("Location");
+				return this._Location;
+			}
+			set
+			{
+				if ((object.Equals(this._Location, value) == false))
+				{
+					this.RaiseDataMemberChanging("Location");
+					this.ValidateProperty("Location", value);
+					this._Location = value;
+					this.RaiseDataMemberChanged("Location");
+				}
 			}
 		}
 		#endregion
 		#region StartTime Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public System.Nullable<System.DateTime> get_StartTime()
+		public System.Nullable<System.DateTime> StartTime
 		{
-			return this._StartTime;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_StartTime(System.Nullable<System.DateTime> value)
-		{
-			if ((object.Equals(this._StartTime, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("StartTime");
-				this.ValidateProperty("StartTime", value);
-				this._StartTime = value;
-				this.RaiseDataMemberChanged("StartTime");
+				return this._StartTime;
+			}
+			set
+			{
+				if ((object.Equals(this._StartTime, value) == false))
+				{
+					this.RaiseDataMemberChanging("StartTime");
+					this.ValidateProperty("StartTime", value);
+					this._StartTime = value;
+					this.RaiseDataMemberChanged("StartTime");
+				}
 			}
 		}
 		#endregion
 		#region EndTime Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public System.Nullable<System.DateTime> get_EndTime()
+		public System.Nullable<System.DateTime> EndTime
 		{
-			return this._EndTime;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_EndTime(System.Nullable<System.DateTime> value)
-		{
-			if ((object.Equals(this._EndTime, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("EndTime");
-				this.ValidateProperty("EndTime", value);
-				this._EndTime = value;
-				this.RaiseDataMemberChanged("EndTime");
+				return this._EndTime;
+			}
+			set
+			{
+				if ((object.Equals(this._EndTime, value) == false))
+				{
+					this.RaiseDataMemberChanging("EndTime");
+					this.ValidateProperty("EndTime", value);
+					this._EndTime = value;
+					this.RaiseDataMemberChanged("EndTime");
+				}
 			}
 		}
 		#endregion
 		#region Description Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public string get_Description()
+		public string Description
 		{
-			return this._Description;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_Description(string value)
-		{
-			if ((object.Equals(this._Description, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("Description");
-				this.ValidateProperty("Description", value);
-				this._Description = value;
-				this.RaiseDataMemberChanged("Description");
+				return this._Description;
+			}
+			set
+			{
+				if ((object.Equals(this._Description, value) == false))
+				{
+					this.RaiseDataMemberChanging("Description");
+					this.ValidateProperty("Description", value);
+					this._Description = value;
+					this.RaiseDataMemberChanged("Description");
+				}
 			}
 		}
 		#endregion
 		#region AllDayEvent Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public System.Nullable<bool> get_AllDayEvent()
+		public System.Nullable<bool> AllDayEvent
 		{
-			return this._AllDayEvent;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_AllDayEvent(System.Nullable<bool> value)
-		{
-			if ((object.Equals(this._AllDayEvent, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("AllDayEvent");
-				this.ValidateProperty("AllDayEvent", value);
-				this._AllDayEvent = value;
-				this.RaiseDataMemberChanged("AllDayEvent");
+				return this._AllDayEvent;
+			}
+			set
+			{
+				if ((object.Equals(this._AllDayEvent, value) == false))
+				{
+					this.RaiseDataMemberChanging("AllDayEvent");
+					this.ValidateProperty("AllDayEvent", value);
+					this._AllDayEvent = value;
+					this.RaiseDataMemberChanged("AllDayEvent");
+				}
 			}
 		}
 		#endregion
 		#region Recurrence Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public System.Nullable<bool> get_Recurrence()
+		public System.Nullable<bool> Recurrence
 		{
-			return this._Recurrence;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_Recurrence(System.Nullable<bool> value)
-		{
-			if ((object.Equals(this._Recurrence, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("Recurrence");
-				this.ValidateProperty("Recurrence", value);
-				this._Recurrence = value;
-				this.RaiseDataMemberChanged("Recurrence");
+				return this._Recurrence;
+			}
+			set
+			{
+				if ((object.Equals(this._Recurrence, value) == false))
+				{
+					this.RaiseDataMemberChanging("Recurrence");
+					this.ValidateProperty("Recurrence", value);
+					this._Recurrence = value;
+					this.RaiseDataMemberChanged("Recurrence");
+				}
 			}
 		}
 		#endregion
 		#region Workspace Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public System.Nullable<bool> get_Workspace()
+		public System.Nullable<bool> Workspace
 		{
-			return this._Workspace;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_Workspace(System.Nullable<bool> value)
-		{
-			if ((object.Equals(this._Workspace, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("Workspace");
-				this.ValidateProperty("Workspace", value);
-				this._Workspace = value;
-				this.RaiseDataMemberChanged("Workspace");
+				return this._Workspace;
+			}
+			set
+			{
+				if ((object.Equals(this._Workspace, value) == false))
+				{
+					this.RaiseDataMemberChanging("Workspace");
+					this.ValidateProperty("Workspace", value);
+					this._Workspace = value;
+					this.RaiseDataMemberChanged("Workspace");
+				}
 			}
 		}
 		#endregion
 		#region Category Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public string get_Category()
+		public string Category
 		{
-			return this._Category;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_Category(string value)
-		{
-			if ((object.Equals(this._Category, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("Category");
-				this.ValidateProperty("Category", value);
-				this._Category = value;
-				this.RaiseDataMemberChanged("Category");
+				return this._Category;
+			}
+			set
+			{
+				if ((object.Equals(this._Category, value) == false))
+				{
+					this.RaiseDataMemberChanging("Category");
+					this.ValidateProperty("Category", value);
+					this._Category = value;
+					this.RaiseDataMemberChanged("Category");
+				}
 			}
 		}
 		#endregion
 		#region LastName Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public string get_LastName()
+		public string LastName
 		{
-			return this._LastName;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_LastName(string value)
-		{
-			if ((object.Equals(this._LastName, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("LastName");
-				this.ValidateProperty("LastName", value);
-				this._LastName = value;
-				this.RaiseDataMemberChanged("LastName");
+				return this._LastName;
+			}
+			set
+			{
+				if ((object.Equals(this._LastName, value) == false))
+				{
+					this.RaiseDataMemberChanging("LastName");
+					this.ValidateProperty("LastName", value);
+					this._LastName = value;
+					this.RaiseDataMemberChanged("LastName");
+				}
 			}
 		}
 		#endregion
 		#region ContentType Property
 		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public string get_ContentType()
+		public string ContentType
 		{
-			return this._ContentType;
-		}
-		
-		[System.Runtime.CompilerServices.SpecialNameAttribute()]
-		public void set_ContentType(string value)
-		{
-			if ((object.Equals(this._ContentType, value) == false))
+			get
 			{
-				this.RaiseDataMemberChanging("ContentType");
-				this.ValidateProperty("ContentType", value);
-				this._ContentType = value;
-				this.RaiseDataMemberChanged("ContentType");
+				return this._ContentType;
+			}
+			set
+			{
+				if ((object.Equals(this._ContentType, value) == false))
+				{
+					this.RaiseDataMemberChanging("ContentType");
+					this.ValidateProperty("ContentType", value);
+					this._ContentType = value;
+					this.RaiseDataMemberChanged("ContentType");
+				}
 			}
 		}
 		#endregion
