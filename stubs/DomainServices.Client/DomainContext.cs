@@ -7,7 +7,7 @@ using System.Linq;
 namespace System.ServiceModel.DomainServices.Client
 {
     /// <summary>The client side of one domain service: its entities and its channel to the service.</summary>
-    public abstract class DomainContext
+    public abstract partial class DomainContext
     {
         EntityContainer container;
 
@@ -34,7 +34,7 @@ namespace System.ServiceModel.DomainServices.Client
     /// "LightSwitchApplication-Implementation-ApplicationDataDomainService.svc" for the service class
     /// LightSwitchApplication.Implementation.ApplicationDataDomainService.
     /// </summary>
-    internal sealed class ServiceDomainClient : DomainClient
+    internal sealed partial class ServiceDomainClient : DomainClient
     {
         internal ServiceDomainClient(Uri serviceUri, Type contractType)
         {

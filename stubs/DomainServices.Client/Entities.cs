@@ -187,7 +187,12 @@ namespace System.ServiceModel.DomainServices.Client
             lock (entities) known = key == null ? null : entities.FirstOrDefault(e => e.state != EntityState.New && Equals(e.GetIdentity(), key));
             if (known != null)
             {
-                if (known.state == EntityState.Unmodified) DataMembers.Copy(entity, known);
+                if (known.state == EntityState.Unmodified)
+                {
+                    DataMembers.Copy(entity, known);
+                    known.state = EntityState.Unmodified;
+                    known.originals = null;
+                }
                 return known;
             }
             lock (entities) entities.Add(entity);

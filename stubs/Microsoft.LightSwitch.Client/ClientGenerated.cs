@@ -6,11 +6,13 @@
 using System;
 using System.Collections;
 using System.Collections.Generic;
+using System.Linq;
 using System.ServiceModel.DomainServices.Client;
 using Microsoft.LightSwitch.Client;
 using Microsoft.LightSwitch.Framework.Base;
 using Microsoft.LightSwitch.Internal;
 using Microsoft.LightSwitch.Model;
+using Microsoft.LightSwitch.Runtime;
 using RiaDomainContext = System.ServiceModel.DomainServices.Client.DomainContext;
 
 namespace Microsoft.LightSwitch.ClientGenerated
@@ -56,7 +58,7 @@ namespace Microsoft.LightSwitch.ClientGenerated.Implementation
     /// The client store of one data service: a RIA domain context over the data service's domain
     /// service on the server, named by its relative address.
     /// </summary>
-    public abstract class DomainContext : RiaDomainContext, IDataServiceImplementation
+    public abstract class DomainContext : RiaDomainContext, IDataServiceImplementation, INavigationLoader
     {
         protected DomainContext(IDataService dataService, DomainClient domainClient) : base(domainClient)
         {
@@ -83,10 +85,28 @@ namespace Microsoft.LightSwitch.ClientGenerated.Implementation
         }
 
         IEnumerable IDataServiceImplementation.ExecuteQuery(string queryName, object[] parameters, IEnumerable<string> includes)
-            => throw new NotImplementedException("The RIA channel from the client to " + ServiceName + " is not written yet, so the query " + queryName + " can't run.");
+            => Load(queryName, parameters, includes);
 
         void IDataServiceImplementation.SaveChanges(IEnumerable<IEntityImplementation> added, IEnumerable<IEntityImplementation> modified, IEnumerable<IEntityImplementation> deleted)
-            => throw new NotImplementedException("The RIA channel from the client to " + ServiceName + " is not written yet, so changes can't be saved.");
+            => SubmitChanges(added.Cast<Entity>().ToList(), modified.Cast<Entity>().ToList(), deleted.Cast<Entity>().ToList());
+
+        readonly HashSet<(object, string)> loadedNavigations = new HashSet<(object, string)>();
+
+        /// <summary>Loads the entities of the reference's type, once for the entity, and returns the one it refers to.</summary>
+        IEntityImplementation INavigationLoader.LoadReference(IEntityImplementation entity, string navigation)
+        {
+            var property = entity.GetType().GetProperty(navigation);
+            if (loadedNavigations.Add((entity, navigation))) Load(AllQueryOf(property.PropertyType), new object[0], new string[0]);
+            return property.GetValue(entity, null) as IEntityImplementation;
+        }
+
+        /// <summary>Loads the entities of the collection's type, once for the entity.</summary>
+        void INavigationLoader.LoadCollection(IEntityImplementation entity, string navigation)
+        {
+            if (!loadedNavigations.Add((entity, navigation))) return;
+            var type = entity.GetType().GetProperty(navigation).PropertyType.GetGenericArguments()[0];
+            Load(AllQueryOf(type), new object[0], new string[0]);
+        }
     }
 }
 
