@@ -156,6 +156,18 @@ namespace System.ServiceModel.DomainServices.Client
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
 
+    /// <summary>The identity of an entity whose key has several members.</summary>
+    public sealed class EntityKey
+    {
+        readonly object[] values;
+        EntityKey(params object[] values) { this.values = values; }
+
+        public static EntityKey Create<T1, T2>(T1 v1, T2 v2) => new EntityKey(v1, v2);
+
+        public override bool Equals(object obj) => obj is EntityKey other && values.SequenceEqual(other.values);
+        public override int GetHashCode() => values.Aggregate(17, (h, v) => h * 31 + (v?.GetHashCode() ?? 0));
+    }
+
     [Flags]
     public enum EntitySetOperations { None = 0, Add = 1, Edit = 2, Remove = 4, All = Add | Edit | Remove }
 

@@ -14,3 +14,13 @@ namespace Microsoft.LightSwitch.Presentation.Framework
 {
     internal static class NamespaceMarker { }
 }
+
+namespace Microsoft.LightSwitch.Presentation.Implementation
+{
+    internal static class NamespaceMarker { }
+}
+
+namespace Microsoft.LightSwitch.Runtime.Shell
+{
+    internal static class NamespaceMarker { }
+}

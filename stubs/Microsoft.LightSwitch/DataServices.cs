@@ -123,22 +123,13 @@ namespace Microsoft.LightSwitch.Framework
         IEnumerable<EntityDetails> Tracked { get; }
     }
 
-    public sealed class EntitySetDetails : IEntitySetDetails
-    {
-        internal EntitySetDetails(string name, DataServiceDetails service) { Name = name; Service = service; }
-        internal DataServiceDetails Service { get; }
-        public string Name { get; }
-        public IDataService DataService => Service.Owner;
-    }
-
     /// <summary>The entities of one type in a data service.</summary>
-    public sealed class EntitySet<TEntity> : IDataServiceQueryable<TEntity>, IEntitySetInternal where TEntity : class, IEntityObject
+    public sealed class EntitySet<TEntity> : ObjectWithDetails<EntitySet<TEntity>, EntitySetDetails<TEntity>>, IDataServiceQueryable<TEntity>, IEntitySetInternal
+        where TEntity : class, IEntityObject
     {
         readonly List<EntityDetails> tracked = new List<EntityDetails>();
 
-        internal EntitySet(string name, DataServiceDetails service) { Details = new EntitySetDetails(name, service); }
-
-        public EntitySetDetails Details { get; }
+        internal EntitySet(string name, DataServiceDetails service) { details = new EntitySetDetails<TEntity>(name, service); }
         IEntitySetDetails IEntitySetInternal.SetDetails => Details;
         Type IEntitySetInternal.EntityType => typeof(TEntity);
         internal DataServiceDetails DataServiceDetails => Details.Service;
@@ -407,6 +398,20 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
 
 namespace Microsoft.LightSwitch.Details.Framework
 {
+    public abstract class EntitySetDetails : IEntitySetDetails
+    {
+        internal EntitySetDetails(string name, DataServiceDetails service) { Name = name; Service = service; }
+        internal DataServiceDetails Service { get; }
+        public string Name { get; }
+        public IDataService DataService => Service.Owner;
+    }
+
+    /// <summary>The details of an entity set: its name and data service.</summary>
+    public sealed class EntitySetDetails<TEntity> : EntitySetDetails where TEntity : class, IEntityObject
+    {
+        internal EntitySetDetails(string name, DataServiceDetails service) : base(name, service) { }
+    }
+
     public sealed class DataServiceEntitySetProperty<TDataService, TDetails, TEntity>
         where TDataService : DataService<TDataService, TDetails>
         where TDetails : DataServiceDetails<TDataService, TDetails>, new()
