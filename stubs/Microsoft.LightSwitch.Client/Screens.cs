@@ -3,8 +3,9 @@
 // loaded from queries, local values), runs in a DataWorkspace of its own, and runs the entries of
 // its class in the framework's order: InitializeDataWorkspace, Created, (queries load), Activated;
 // Saving, Saved or SaveError; Closing. Selecting an item, or setting a local value, makes the
-// queries that depend on it run again. Screen code runs with the screen's DataWorkspace as the
-// ambient one, so a New entity joins it.
+// queries that depend on it run again; a row added to a collection that lists an entity's
+// navigation property belongs to that entity. Screen code runs with the screen's DataWorkspace as
+// the ambient one, so a New entity joins it.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -14,6 +15,7 @@ using Microsoft.LightSwitch.Client;
 using Microsoft.LightSwitch.Details.Client;
 using Microsoft.LightSwitch.Details.Framework.Base;
 using Microsoft.LightSwitch.Details.Framework.Client;
+using Microsoft.LightSwitch.Framework;
 using Microsoft.LightSwitch.Framework.Base;
 using Microsoft.LightSwitch.Framework.Client;
 using Microsoft.LightSwitch.Runtime;
@@ -226,6 +228,25 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
             }
         }
 
+        /// <summary>
+        /// A row added to a collection that lists an entity's navigation property belongs to that
+        /// entity: the nearest screen value before the collection (an entity, or a collection's
+        /// selected row) with a collection of the row's type becomes the row's reference.
+        /// </summary>
+        internal void JoinOwner(IScreenPropertyCore collection, IEntityObject item)
+        {
+            var listType = typeof(EntityCollection<>).MakeGenericType(item.GetType());
+            foreach (var p in ScreenProperties().TakeWhile(p => !ReferenceEquals(p, collection)).Reverse())
+            {
+                var owner = (p.Value as IVisualCollection)?.SelectedItem as IEntityObject ?? p.Value as IEntityObject;
+                if (owner == null || !owner.Details.GetProperties().Any(o => o.PropertyType == listType)) continue;
+                var reference = item.Details.GetProperties().FirstOrDefault(r => r.PropertyType == owner.GetType() && !r.IsReadOnly);
+                if (reference == null) continue;
+                item.GetType().GetProperty(reference.Name).SetValue(item, owner, null);
+                return;
+            }
+        }
+
         ValidationResults IScreenDetails.ValidationResults
         {
             get
@@ -360,7 +381,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
         readonly TDetails details;
         readonly Entry entry;
         List<T> items = new List<T>();
-        bool loaded;
+        bool loaded, listsNavigation;
         T selected;
         Exception loadError;
 
@@ -400,6 +421,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
                 try
                 {
                     var query = entry.CreateQuery?.Invoke(details, new object[0]);
+                    listsNavigation = query is LocalQuery<T>;
                     result = query == null ? new List<T>() : query.Execute().Cast<T>().ToList();
                 }
                 catch (Exception e)
@@ -447,6 +469,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
                 var set = Host.SetIn<T>(details.Workspace)
                           ?? throw new InvalidOperationException("The screen's DataWorkspace has no entity set of " + typeof(T).Name + ".");
                 item = set.AddNew();
+                if (listsNavigation) details.JoinOwner(this, item);
                 items.Add(item);
                 entry.OnCollectionChanged?.Invoke(details.screen, new NotifyCollectionChangedEventArgs(NotifyCollectionChangedAction.Add, item));
             }
