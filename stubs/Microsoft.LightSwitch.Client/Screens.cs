@@ -247,6 +247,14 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
             }
         }
 
+        /// <summary>Runs a property's rules, adding what they find.</summary>
+        internal void RunRules(string property, Action<TScreen, ScreenValidationResultsBuilder> rules, List<ValidationResult> into)
+        {
+            var b = new ScreenValidationResultsBuilder(screen, property);
+            rules?.Invoke(screen, b);
+            into.AddRange(b.Results);
+        }
+
         ValidationResults IScreenDetails.ValidationResults
         {
             get
@@ -372,69 +380,112 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
         internal TDetails details;
     }
 
-    /// <summary>A screen collection: the entities its query gives, with a selection.</summary>
-    public sealed class ScreenCollectionProperty<TScreen, TDetails, T> : IScreenPropertyCore, ICollectionSource<T>
+    /// <summary>A screen collection or reference: a read-only value its query loads when first read and again once invalidated.</summary>
+    public abstract class ScreenQueryProperty<TScreen, TDetails, TValue, TResult> : IScreenPropertyCore
         where TScreen : ScreenObject<TScreen, TDetails>
         where TDetails : ScreenDetails<TScreen, TDetails>, new()
-        where T : class, IEntityObject
+        where TResult : class
     {
-        readonly TDetails details;
-        readonly Entry entry;
-        List<T> items = new List<T>();
-        bool loaded, listsNavigation;
-        T selected;
-        Exception loadError;
+        internal readonly TDetails details;
+        /// <summary>What the query last gave.</summary>
+        internal TResult result;
+        readonly string refusal;
+        readonly Action<TScreen, ScreenValidationResultsBuilder> validate;
+        readonly Func<TDetails, object[], IDataServiceQueryable> createQuery;
+        readonly Action<TScreen, bool> onLoaded;
+        bool loaded;
 
-        internal ScreenCollectionProperty(TDetails details, Entry entry)
+        internal ScreenQueryProperty(TDetails details, string name, string refusal, Action<TScreen, ScreenValidationResultsBuilder> validate,
+            Func<TDetails, object[], IDataServiceQueryable> createQuery, Action<TScreen, bool> onLoaded)
         {
-            this.details = details; this.entry = entry;
-            Value = new VisualCollection<T>(this);
+            this.details = details; Name = name; this.refusal = refusal;
+            this.validate = validate; this.createQuery = createQuery; this.onLoaded = onLoaded;
         }
 
-        public string Name => entry.Name;
-        public VisualCollection<T> Value { get; }
+        public string Name { get; }
+        public abstract TValue Value { get; }
 
-        Type IScreenProperty.PropertyType => typeof(VisualCollection<T>);
+        /// <summary>Why the query failed, if it did.</summary>
+        internal Exception LoadError { get; private set; }
+
+        Type IScreenProperty.PropertyType => typeof(TValue);
         object IScreenProperty.Value
         {
             get => Value;
-            set => throw new InvalidOperationException(Name + " is a collection: select, add or delete its items instead.");
+            set => throw new InvalidOperationException(Name + refusal);
         }
         bool IScreenProperty.IsReadOnly => true;
         bool IScreenPropertyCore.IsQuery => true;
 
         internal void EnsureLoaded() { if (!loaded) Load(); }
+        internal void Reload() { loaded = false; Load(); }
         void IScreenPropertyCore.EnsureLoaded() => EnsureLoaded();
         void IScreenPropertyCore.Invalidate() => loaded = false;
-        void IScreenPropertyCore.Validate(List<ValidationResult> into)
-        {
-            var b = new ScreenValidationResultsBuilder(details.screen, Name);
-            entry.Validate?.Invoke(details.screen, b);
-            into.AddRange(b.Results);
-        }
+        void IScreenPropertyCore.Validate(List<ValidationResult> into) => details.RunRules(Name, validate, into);
 
         void Load()
         {
             using (details.Scope())
             {
-                List<T> result;
-                try
-                {
-                    var query = entry.CreateQuery?.Invoke(details, new object[0]);
-                    listsNavigation = query is LocalQuery<T>;
-                    result = query == null ? new List<T>() : query.Execute().Cast<T>().ToList();
-                }
+                TResult fetched;
+                try { fetched = Fetch(createQuery?.Invoke(details, new object[0])); }
                 catch (Exception e)
                 {
-                    items = new List<T>(); loaded = true; loadError = e;
-                    entry.OnLoaded?.Invoke(details.screen, false);
+                    Failed(); loaded = true; LoadError = e;
+                    onLoaded?.Invoke(details.screen, false);
                     throw;
                 }
-                items = result; loaded = true; loadError = null;
-                entry.OnLoaded?.Invoke(details.screen, true);
-                entry.OnCollectionChanged?.Invoke(details.screen, new NotifyCollectionChangedEventArgs(NotifyCollectionChangedAction.Reset));
-                Select(selected != null && items.Contains(selected) ? selected : items.FirstOrDefault());
+                loaded = true; LoadError = null;
+                var old = result;
+                result = fetched;
+                onLoaded?.Invoke(details.screen, true);
+                if (!ReferenceEquals(old, fetched)) Changed();
             }
+        }
+
+        /// <summary>Runs the query (null when the screen gives none).</summary>
+        internal abstract TResult Fetch(IDataServiceQueryable query);
+        /// <summary>What a failed query leaves.</summary>
+        internal virtual void Failed() { }
+        /// <summary>Runs after the Loaded code when the query gave a new result.</summary>
+        internal abstract void Changed();
+
+        public override string ToString() => Name;
+    }
+
+    /// <summary>A screen collection: the entities its query gives, with a selection.</summary>
+    public sealed class ScreenCollectionProperty<TScreen, TDetails, T> : ScreenQueryProperty<TScreen, TDetails, VisualCollection<T>, List<T>>, ICollectionSource<T>
+        where TScreen : ScreenObject<TScreen, TDetails>
+        where TDetails : ScreenDetails<TScreen, TDetails>, new()
+        where T : class, IEntityObject
+    {
+        readonly Entry entry;
+        bool listsNavigation;
+        T selected;
+
+        internal ScreenCollectionProperty(TDetails details, Entry entry)
+            : base(details, entry.Name, " is a collection: select, add or delete its items instead.", entry.Validate, entry.CreateQuery, entry.OnLoaded)
+        {
+            this.entry = entry;
+            result = new List<T>();
+            Value = new VisualCollection<T>(this);
+        }
+
+        public override VisualCollection<T> Value { get; }
+        List<T> items => result;
+
+        internal override List<T> Fetch(IDataServiceQueryable query)
+        {
+            listsNavigation = query is LocalQuery<T>;
+            return query == null ? new List<T>() : query.Execute().Cast<T>().ToList();
+        }
+
+        internal override void Failed() => result = new List<T>();
+
+        internal override void Changed()
+        {
+            entry.OnCollectionChanged?.Invoke(details.screen, new NotifyCollectionChangedEventArgs(NotifyCollectionChangedAction.Reset));
+            Select(selected != null && items.Contains(selected) ? selected : items.FirstOrDefault());
         }
 
         void Select(T item)
@@ -458,7 +509,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
             }
         }
 
-        Exception ICollectionSource<T>.LoadError => loadError;
+        Exception ICollectionSource<T>.LoadError => LoadError;
 
         T ICollectionSource<T>.AddNew()
         {
@@ -491,13 +542,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
             Select(items.FirstOrDefault());
         }
 
-        void ICollectionSource<T>.Refresh()
-        {
-            loaded = false;
-            Load();
-        }
-
-        public override string ToString() => Name;
+        void ICollectionSource<T>.Refresh() => Reload();
 
         public sealed class Data : DetailsData { }
 
@@ -523,73 +568,25 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
     }
 
     /// <summary>A screen reference: the first entity its query gives.</summary>
-    public sealed class ScreenReferenceProperty<TScreen, TDetails, T> : IScreenPropertyCore
+    public sealed class ScreenReferenceProperty<TScreen, TDetails, T> : ScreenQueryProperty<TScreen, TDetails, T, T>
         where TScreen : ScreenObject<TScreen, TDetails>
         where TDetails : ScreenDetails<TScreen, TDetails>, new()
         where T : class, IEntityObject
     {
-        readonly TDetails details;
         readonly Entry entry;
-        T value;
-        bool loaded;
 
-        internal ScreenReferenceProperty(TDetails details, Entry entry) { this.details = details; this.entry = entry; }
+        internal ScreenReferenceProperty(TDetails details, Entry entry)
+            : base(details, entry.Name, " is loaded by its query and can't be set.", entry.Validate, entry.CreateQuery, entry.OnLoaded) { this.entry = entry; }
 
-        public string Name => entry.Name;
+        public override T Value { get { EnsureLoaded(); return result; } }
 
-        public T Value { get { EnsureLoaded(); return value; } }
+        internal override T Fetch(IDataServiceQueryable query) => query == null ? null : query.Execute().Cast<T>().FirstOrDefault();
 
-        /// <summary>Why the reference's query failed, if it did.</summary>
-        internal Exception LoadError { get; private set; }
-
-        Type IScreenProperty.PropertyType => typeof(T);
-        object IScreenProperty.Value
+        internal override void Changed()
         {
-            get => Value;
-            set => throw new InvalidOperationException(Name + " is loaded by its query and can't be set.");
+            details.Invalidate(this);
+            entry.OnValueChanged?.Invoke(details.screen);
         }
-        bool IScreenProperty.IsReadOnly => true;
-        bool IScreenPropertyCore.IsQuery => true;
-
-        internal void EnsureLoaded() { if (!loaded) Load(); }
-        void IScreenPropertyCore.EnsureLoaded() => EnsureLoaded();
-        void IScreenPropertyCore.Invalidate() => loaded = false;
-        void IScreenPropertyCore.Validate(List<ValidationResult> into)
-        {
-            var b = new ScreenValidationResultsBuilder(details.screen, Name);
-            entry.Validate?.Invoke(details.screen, b);
-            into.AddRange(b.Results);
-        }
-
-        void Load()
-        {
-            using (details.Scope())
-            {
-                T result;
-                try
-                {
-                    var query = entry.CreateQuery?.Invoke(details, new object[0]);
-                    result = query == null ? null : query.Execute().Cast<T>().FirstOrDefault();
-                }
-                catch (Exception e)
-                {
-                    loaded = true; LoadError = e;
-                    entry.OnLoaded?.Invoke(details.screen, false);
-                    throw;
-                }
-                loaded = true; LoadError = null;
-                var old = value;
-                value = result;
-                entry.OnLoaded?.Invoke(details.screen, true);
-                if (!ReferenceEquals(old, result))
-                {
-                    details.Invalidate(this);
-                    entry.OnValueChanged?.Invoke(details.screen);
-                }
-            }
-        }
-
-        public override string ToString() => Name;
 
         public sealed class Data : DetailsData { }
 
@@ -651,12 +648,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Client
         bool IScreenPropertyCore.IsQuery => false;
         void IScreenPropertyCore.EnsureLoaded() { }
         void IScreenPropertyCore.Invalidate() { }
-        void IScreenPropertyCore.Validate(List<ValidationResult> into)
-        {
-            var b = new ScreenValidationResultsBuilder(details.screen, Name);
-            entry.Validate?.Invoke(details.screen, b);
-            into.AddRange(b.Results);
-        }
+        void IScreenPropertyCore.Validate(List<ValidationResult> into) => details.RunRules(Name, entry.Validate, into);
 
         static object Convert(object v)
         {
