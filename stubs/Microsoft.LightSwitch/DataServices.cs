@@ -327,6 +327,9 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
         internal readonly List<IDataService> services = new List<IDataService>();
         internal abstract IDataWorkspace Workspace { get; }
 
+        /// <summary>All data services of the workspace (each is made on first use).</summary>
+        internal abstract IEnumerable<IDataService> AllServices();
+
         public IEnumerable<IDataService> DataServices { get { lock (services) return services.ToList(); } }
         public bool HasChanges => DataServices.Any(s => s.Details.HasChanges);
 
@@ -349,8 +352,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
         internal TDataWorkspace workspace;
         internal override IDataWorkspace Workspace => workspace;
 
-        /// <summary>All data services of the workspace (each is made on first use).</summary>
-        internal IEnumerable<IDataService> AllServices()
+        internal override IEnumerable<IDataService> AllServices()
         {
             EntryRegistry<TDetails>.Ensure();
             return EntryRegistry<TDetails>.Entries.OfType<IDataServiceEntry<TDetails>>().Select(e => e.ServiceFor((TDetails)(object)this)).ToList();

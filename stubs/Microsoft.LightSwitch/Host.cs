@@ -71,12 +71,7 @@ namespace Microsoft.LightSwitch.Runtime
             return null;
         }
 
-        internal static IEnumerable<IDataService> AllServices(IDataWorkspace ws)
-        {
-            var details = ws.Details;
-            var all = details.GetType().GetMethod("AllServices", BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.FlattenHierarchy);
-            return (IEnumerable<IDataService>)all.Invoke(details, null);
-        }
+        internal static IEnumerable<IDataService> AllServices(IDataWorkspace ws) => ((DataWorkspaceDetails)ws.Details).AllServices();
 
         /// <summary>The set of T in the data service of the given entity set's data service, or its workspace.</summary>
         internal static EntitySet<T> SetOf<T>(DataServiceDetails service) where T : class, IEntityObject
