@@ -30,9 +30,7 @@ namespace Microsoft.LightSwitch
     public sealed class ValidationResults : ReadOnlyCollection<ValidationResult>
     {
         public ValidationResults(IList<ValidationResult> list) : base(list) { }
-        public bool HasErrors => this.Any(r => r.Severity == ValidationSeverity.Error);
         public IEnumerable<ValidationResult> Errors => this.Where(r => r.Severity == ValidationSeverity.Error);
-        public IEnumerable<ValidationResult> Warnings => this.Where(r => r.Severity == ValidationSeverity.Warning);
     }
 
     public abstract class ValidationResultsBuilder
@@ -51,7 +49,6 @@ namespace Microsoft.LightSwitch
         public void AddPropertyError(string message) => Add(message, ValidationSeverity.Error, PropertyName);
         public void AddPropertyResult(string message, ValidationSeverity severity) => Add(message, severity, PropertyName);
         public void AddEntityError(string message) => Add(message, ValidationSeverity.Error, null);
-        public void AddEntityResult(string message, ValidationSeverity severity) => Add(message, severity, null);
     }
 
     /// <summary>Collects the results of a server entity set's Validate method.</summary>
@@ -74,14 +71,7 @@ namespace Microsoft.LightSwitch
         public ValidationResults ValidationResults { get; }
     }
 
-    public class DataServiceOperationException : Exception
-    {
-        public DataServiceOperationException(string message) : base(message) { }
-    }
-
-    public interface IBusinessObject { }
-
-    public interface IEntityObject : IBusinessObject
+    public interface IEntityObject
     {
         IEntityDetails Details { get; }
     }
@@ -187,7 +177,6 @@ namespace Microsoft.LightSwitch.Details
         ValidationResults ValidationResults { get; }
         IEntitySetDetails EntitySetDetails { get; }
         void Delete();
-        void DiscardChanges();
         IEnumerable<IEntityProperty> GetProperties();
     }
 
@@ -221,7 +210,6 @@ namespace Microsoft.LightSwitch.Details
         IDataWorkspace DataWorkspace { get; }
         bool HasChanges { get; }
         void SaveChanges();
-        void DiscardChanges();
     }
 
     public interface IDataWorkspaceDetails
@@ -229,7 +217,6 @@ namespace Microsoft.LightSwitch.Details
         IEnumerable<IDataService> DataServices { get; }
         bool HasChanges { get; }
         void SaveChanges();
-        void DiscardChanges();
     }
 }
 

@@ -251,11 +251,6 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
                 changes.Where(d => d.EntityState == EntityState.Deleted).Select(d => d.Implementation).ToList());
             foreach (var d in changes) d.AcceptChanges();
         }
-
-        public void DiscardChanges()
-        {
-            foreach (var d in Changes) d.DiscardChanges();
-        }
     }
 
     public abstract class DataServiceDetails<TDataService, TDetails> : DataServiceDetails
@@ -337,11 +332,6 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
         public void SaveChanges()
         {
             foreach (var s in DataServices.Where(s => s.Details.HasChanges)) s.Details.SaveChanges();
-        }
-
-        public void DiscardChanges()
-        {
-            foreach (var s in DataServices) s.Details.DiscardChanges();
         }
     }
 

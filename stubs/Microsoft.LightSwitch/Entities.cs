@@ -123,22 +123,12 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
             else if (state != EntityState.Discarded) state = EntityState.Deleted;
         }
 
-        public void DiscardChanges()
-        {
-            if (state == EntityState.Added) { state = EntityState.Discarded; entitySet?.Forget(this); return; }
-            RestoreOriginals();
-            if (state == EntityState.Modified || state == EntityState.Deleted) state = EntityState.Unchanged;
-        }
-
         internal abstract bool AllowsSaveWithErrors { get; }
-        internal abstract void RestoreOriginals();
-        internal abstract void ClearOriginals();
 
         internal void AcceptChanges()
         {
             if (state == EntityState.Deleted) { state = EntityState.Discarded; entitySet?.Forget(this); }
             else if (state != EntityState.Discarded) state = EntityState.Unchanged;
-            ClearOriginals();
         }
 
         internal string Summary()
@@ -155,7 +145,6 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
         where TDetails : EntityDetails<TEntity, TDetails>, new()
     {
         internal TEntity entity;
-        internal readonly Dictionary<string, object> originals = new Dictionary<string, object>();
 
         public override IEntityObject Entity => entity;
 
@@ -252,7 +241,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
             if (entry.SetImplementationValue == null) throw new InvalidOperationException(entry.Name + " is read-only.");
             var old = entry.GetImplementationValue(d);
             if (Equals(old, value)) return;
-            d.BeforeChange(entry.Name, old);
+            d.BeforeChange();
             entry.SetImplementationValue(d, value);
             d.AfterChange(entry.Name);
             entry.OnValueChanged?.Invoke(entity);
@@ -271,7 +260,7 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
             var d = entity.details;
             var old = entry.GetImplementationValue(d);
             if (ReferenceEquals(old, value)) return;
-            d.BeforeChange(entry.Name, old);
+            d.BeforeChange();
             entry.SetImplementationValue(d, value);
             d.AfterChange(entry.Name);
             entry.OnValueChanged?.Invoke(entity);
@@ -306,23 +295,14 @@ namespace Microsoft.LightSwitch.Details.Framework.Base
 
         // ---- change tracking ----
 
-        internal void BeforeChange(string name, object oldValue)
+        internal void BeforeChange()
         {
             if (state == EntityState.Deleted || state == EntityState.Discarded)
                 throw new InvalidOperationException("A deleted entity can't be changed.");
             if (state == EntityState.Unchanged) state = EntityState.Modified;
-            if (state == EntityState.Modified && !originals.ContainsKey(name)) originals[name] = oldValue;
         }
 
         internal void AfterChange(string name) => entity.OnPropertyChanged(name);
-
-        internal override void RestoreOriginals()
-        {
-            foreach (var p in GetProperties().OfType<IRestorableProperty>()) p.Restore(originals);
-            originals.Clear();
-        }
-
-        internal override void ClearOriginals() => originals.Clear();
 
         // ---- validation ----
 
@@ -418,11 +398,6 @@ namespace Microsoft.LightSwitch.Details.Framework
         IEntityProperty CreateFor(TDetails details);
     }
 
-    internal interface IRestorableProperty
-    {
-        void Restore(IDictionary<string, object> originals);
-    }
-
     public class EntityCommandSet<TEntity, TDetails> { }
 
     public class EntityMethodSet<TEntity, TDetails> { }
@@ -441,7 +416,7 @@ namespace Microsoft.LightSwitch.Details.Framework
         public override string ToString() => Name + " = " + BoxedValue;
     }
 
-    public sealed class EntityStorageProperty<TEntity, TDetails, TValue> : EntityPropertyBase<TEntity, TDetails>, IEntityStorageProperty, IRestorableProperty
+    public sealed class EntityStorageProperty<TEntity, TDetails, TValue> : EntityPropertyBase<TEntity, TDetails>, IEntityStorageProperty
         where TEntity : EntityObject<TEntity, TDetails>
         where TDetails : EntityDetails<TEntity, TDetails>, new()
     {
@@ -457,13 +432,6 @@ namespace Microsoft.LightSwitch.Details.Framework
         object IEntityStorageProperty.Value { get => Value; set => Value = (TValue)Convert(value); }
         public override bool IsReadOnly => entry.SetImplementationValue == null || entry.ComputeIsReadOnly(details.entity);
         public override Type PropertyType => typeof(TValue);
-        public bool IsChanged => details.originals.ContainsKey(Name);
-        public TValue OriginalValue => details.originals.TryGetValue(Name, out var v) ? (TValue)v : Value;
-
-        void IRestorableProperty.Restore(IDictionary<string, object> originals)
-        {
-            if (originals.TryGetValue(Name, out var v) && entry.SetImplementationValue != null) entry.SetImplementationValue(details, (TValue)v);
-        }
 
         static object Convert(object value)
         {
@@ -520,7 +488,7 @@ namespace Microsoft.LightSwitch.Details.Framework
         }
     }
 
-    public sealed class EntityReferenceProperty<TEntity, TDetails, TValue> : EntityPropertyBase<TEntity, TDetails>, IRestorableProperty
+    public sealed class EntityReferenceProperty<TEntity, TDetails, TValue> : EntityPropertyBase<TEntity, TDetails>
         where TEntity : EntityObject<TEntity, TDetails>
         where TDetails : EntityDetails<TEntity, TDetails>, new()
         where TValue : class, IEntityObject
@@ -535,11 +503,6 @@ namespace Microsoft.LightSwitch.Details.Framework
         internal override object BoxedValue => Value;
         public override bool IsReadOnly => entry.ComputeIsReadOnly(details.entity);
         public override Type PropertyType => typeof(TValue);
-
-        void IRestorableProperty.Restore(IDictionary<string, object> originals)
-        {
-            if (originals.TryGetValue(Name, out var v)) entry.SetImplementationValue(details, (TValue)v);
-        }
 
         public sealed class Data : DetailsData { }
 
