@@ -33,7 +33,9 @@ Public Class EmployeeVacationsTests
         Next
         screen.Save()
         screen.Employees.SelectedItem = screen.Employees.Single(Function(e) e.LastName = "Leverling")
-        screen.Calendars.First().Title = "Autumn Leverling"
+        Dim autumn = screen.Calendars.First()
+        autumn.Title = "Autumn Leverling"
+        autumn.Category = "Holiday"
         screen.Save()
         StartSite()
 
@@ -43,6 +45,7 @@ Public Class EmployeeVacationsTests
         Assert.Equal({"Spring Fuller", "Summer Fuller"}, Titles(again, again.Employees.Single(Function(e) e.LastName = "Fuller")))
         Assert.Equal({"Autumn Leverling", "Summer Leverling"}, Titles(again, janet))
         Assert.Same(janet, again.Calendars.First().Employee)
+        Assert.Equal("Holiday", New DataWorkspace().EmployeeVacationsData.Calendars_Single(autumn.Id).Category)
     End Sub
 
     <Fact>
