@@ -155,7 +155,8 @@ namespace Microsoft.LightSwitch.ServerGenerated.Implementation
             Service.SaveChanges();
             foreach (var pair in sent)
             {
-                UpdateResult(pair.Key, pair.Value);
+                // A new item comes back with the values the service gave it; an update comes back with no body.
+                if (added.Contains(pair.Key)) UpdateResult(pair.Key, pair.Value);
                 if (pair.Key is IAstoriaEntityImplementation astoria) astoria.ETag = Service.GetEntityDescriptor(pair.Value)?.ETag;
             }
             ObjectContext.AcceptAllChanges();

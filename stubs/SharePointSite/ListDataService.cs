@@ -1,7 +1,8 @@
 // Stand-in for the SharePoint team site's listdata service (_vti_bin/listdata.svc) that the
 // EmployeeVacationsData data source reaches through TeamSiteDataContext: OData v2 over Atom for
-// the Calendar and UserInformationList lists, as a System.Data.Services.Client context reads and
-// writes them.
+// the Calendar and UserInformationList lists, serving what that System.Data.Services.Client
+// context sends: GET of a list as a feed (all items, or those of the $filter its by-key queries
+// send), POST of a new item, and MERGE and DELETE of one item under its ETag (If-Match).
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -25,12 +26,10 @@ namespace SharePointSite
         static readonly XNamespace Atom = "http://www.w3.org/2005/Atom";
         static readonly XNamespace D = "http://schemas.microsoft.com/ado/2007/08/dataservices";
         static readonly XNamespace M = "http://schemas.microsoft.com/ado/2007/08/dataservices/metadata";
-        static readonly XNamespace App = "http://www.w3.org/2007/app";
         const string RelatedRel = "http://schemas.microsoft.com/ado/2007/08/dataservices/related/";
         const string SchemeUri = "http://schemas.microsoft.com/ado/2007/08/dataservices/scheme";
 
         readonly Dictionary<string, SiteList> lists = new Dictionary<string, SiteList>(StringComparer.Ordinal);
-        readonly SiteList users;
         readonly object gate = new object();
 
         public ListDataService(string dataFolder)
@@ -42,7 +41,7 @@ namespace SharePointSite
                 list.Load();
                 lists.Add(schema.EntitySet, list);
             }
-            users = lists[ListSchema.UserInformationList.EntitySet];
+            var users = lists[ListSchema.UserInformationList.EntitySet];
             if (!users.Exists)
             {
                 // A new site has one member, its owner, who is the author of items created
@@ -65,7 +64,6 @@ namespace SharePointSite
             public byte[] Body;
             public string ETag;
             public string Location;
-            public string Version = "1.0;";
         }
 
         /// <summary>Answers one request; never throws.</summary>
@@ -74,8 +72,6 @@ namespace SharePointSite
             var request = context.Request;
             Reply reply;
             string method = request.HttpMethod.ToUpperInvariant();
-            string tunnel = request.Headers["X-HTTP-Method"];
-            if (method == "POST" && !string.IsNullOrEmpty(tunnel)) method = tunnel.ToUpperInvariant();
             try
             {
                 lock (gate) reply = Dispatch(method, request);
@@ -106,7 +102,7 @@ namespace SharePointSite
             try
             {
                 response.StatusCode = reply.Status;
-                response.Headers["DataServiceVersion"] = reply.Version;
+                response.Headers["DataServiceVersion"] = "1.0;";
                 response.Headers["Cache-Control"] = "no-cache";
                 if (reply.ETag != null) response.Headers["ETag"] = reply.ETag;
                 if (reply.Location != null) response.Headers["Location"] = reply.Location;
@@ -155,190 +151,83 @@ namespace SharePointSite
 
         // ---- request routing -------------------------------------------------------------
 
-        /// <summary>The parsed resource path: list, optional key, optional navigation or $count.</summary>
-        sealed class Target
-        {
-            public SiteList List;
-            public int? Key;
-            public string Navigation;   // CreatedBy / ModifiedBy
-            public bool Count;
-        }
-
+        /// <summary>
+        /// The client's resource paths: a list ("Calendar", or "Calendar()" when it reads) and one
+        /// item of a list ("Calendar(3)").
+        /// </summary>
         Reply Dispatch(string method, HttpListenerRequest request)
         {
             string raw = request.RawUrl;
             int q = raw.IndexOf('?');
             string path = q < 0 ? raw : raw.Substring(0, q);
-            var query = ParseQuery(q < 0 ? string.Empty : raw.Substring(q + 1));
+            if (!path.StartsWith(ServicePath + "/", StringComparison.Ordinal))
+                throw new HttpError(404, "Resource not found for '" + path + "'.");
+            string serviceRoot = "http://" + request.Url.Authority + ServicePath + "/";
+            path = path.Substring(ServicePath.Length).Trim('/');
 
-            // The service answers under /_vti_bin/listdata.svc; a client that was given the
-            // service address itself as the site address is answered at / as well.
-            string rootPath = "/";
-            if (path.StartsWith(ServicePath, StringComparison.OrdinalIgnoreCase))
-            {
-                rootPath = path.Substring(0, ServicePath.Length) + "/";
-                path = path.Substring(ServicePath.Length);
-            }
-            string serviceRoot = "http://" + request.Url.Authority + rootPath;
-            path = Uri.UnescapeDataString(path.Trim('/'));
-
-            if (path.Length == 0)
-            {
-                if (method != "GET") throw new HttpError(405, "Method not allowed on the service document.");
-                return ServiceDocument(serviceRoot);
-            }
-
-            var target = ParsePath(path);
-            switch (method)
-            {
-                case "GET":
-                    return Get(target, query, serviceRoot);
-                case "POST":
-                    if (target.Key != null || target.Navigation != null || target.Count)
-                        throw new HttpError(405, "POST is accepted on a list only.");
-                    return Insert(target.List, ReadEntry(request, target.List.Schema), serviceRoot);
-                case "MERGE":
-                case "PUT":
-                    return Update(Single(target, request), ReadEntry(request, target.List.Schema), method == "PUT", target.List);
-                case "DELETE":
-                    var item = Single(target, request);
-                    target.List.Delete(item);
-                    return new Reply { Status = 204 };
-                default:
-                    throw new HttpError(405, "Method '" + method + "' is not supported.");
-            }
-        }
-
-        static Dictionary<string, string> ParseQuery(string text)
-        {
-            var result = new Dictionary<string, string>(StringComparer.Ordinal);
-            foreach (var part in text.Split(new[] { '&' }, StringSplitOptions.RemoveEmptyEntries))
-            {
-                int eq = part.IndexOf('=');
-                string name = Decode(eq < 0 ? part : part.Substring(0, eq));
-                string value = eq < 0 ? string.Empty : Decode(part.Substring(eq + 1));
-                result[name] = value;
-            }
-            return result;
-        }
-
-        static string Decode(string s)
-        {
-            return Uri.UnescapeDataString(s.Replace('+', ' '));
-        }
-
-        Target ParsePath(string path)
-        {
-            var segments = path.Split('/');
-            var target = new Target();
-            string first = segments[0];
-            string keyText = null;
-            int paren = first.IndexOf('(');
+            string name = path;
+            int? key = null;
+            int paren = path.IndexOf('(');
             if (paren >= 0)
             {
-                if (!first.EndsWith(")", StringComparison.Ordinal)) throw new HttpError(400, "Bad segment '" + first + "'.");
-                keyText = first.Substring(paren + 1, first.Length - paren - 2).Trim();
-                first = first.Substring(0, paren);
+                if (!path.EndsWith(")", StringComparison.Ordinal)) throw new HttpError(400, "Bad segment '" + path + "'.");
+                string keyText = path.Substring(paren + 1, path.Length - paren - 2);
+                name = path.Substring(0, paren);
+                if (keyText.Length > 0) key = int.Parse(keyText, NumberStyles.Integer, CultureInfo.InvariantCulture);
             }
-            if (!lists.TryGetValue(first, out target.List))
-                throw new HttpError(404, "Resource not found for the segment '" + first + "'.");
-            if (!string.IsNullOrEmpty(keyText))
+            SiteList list;
+            if (!lists.TryGetValue(name, out list))
+                throw new HttpError(404, "Resource not found for the segment '" + name + "'.");
+
+            if (key == null && method == "GET")
+                return Feed(list, Filter(q < 0 ? string.Empty : raw.Substring(q + 1)), serviceRoot);
+            if (key == null && method == "POST")
+                return Insert(list, ReadEntry(request, list.Schema), serviceRoot);
+            if (key != null && method == "MERGE")
             {
-                if (keyText.StartsWith("Id=", StringComparison.Ordinal)) keyText = keyText.Substring(3).Trim();
-                int key;
-                if (!int.TryParse(keyText, NumberStyles.Integer, CultureInfo.InvariantCulture, out key))
-                    throw new HttpError(400, "Bad key '" + keyText + "'.");
-                target.Key = key;
+                var item = Single(list, key.Value, request);
+                list.Update(item, ReadEntry(request, list.Schema));
+                return new Reply { Status = 204, ETag = item.ETag };
             }
-            for (int i = 1; i < segments.Length; i++)
+            if (key != null && method == "DELETE")
             {
-                string segment = segments[i];
-                if (segment.Length == 0) continue;
-                if (segment == "$count" && target.Key == null && target.Navigation == null && i == segments.Length - 1)
-                    target.Count = true;
-                else if (target.Key != null && target.Navigation == null && i == 1
-                         && target.List.Schema.References.Any(r => r.Navigation == segment))
-                    target.Navigation = segment;
-                else
-                    throw new HttpError(404, "Resource not found for the segment '" + segment + "'.");
+                list.Delete(Single(list, key.Value, request));
+                return new Reply { Status = 204 };
             }
-            return target;
+            throw new HttpError(405, "Method '" + method + "' is not supported on '" + path + "'.");
         }
 
-        ListItem Single(Target target, HttpListenerRequest request)
+        /// <summary>The $filter option of the query string, or null.</summary>
+        static string Filter(string query)
         {
-            if (target.Key == null || target.Navigation != null || target.Count)
-                throw new HttpError(405, "This method is accepted on a single list item only.");
-            var item = target.List.Find(target.Key.Value);
-            if (item == null) throw new HttpError(404, "Resource not found for the segment '" + target.List.Schema.EntitySet + "(" + target.Key + ")'.");
+            foreach (var part in query.Split('&'))
+                if (part.StartsWith("$filter=", StringComparison.Ordinal))
+                    return Uri.UnescapeDataString(part.Substring("$filter=".Length));
+            return null;
+        }
+
+        static ListItem Single(SiteList list, int key, HttpListenerRequest request)
+        {
+            var item = list.Find(key);
+            if (item == null) throw new HttpError(404, "Resource not found for the segment '" + list.Schema.EntitySet + "(" + key + ")'.");
             string ifMatch = request.Headers["If-Match"];
-            if (!string.IsNullOrEmpty(ifMatch) && ifMatch.Trim() != "*"
-                && !ifMatch.Split(',').Any(tag => tag.Trim() == item.ETag))
+            if (!string.IsNullOrEmpty(ifMatch) && ifMatch.Trim() != item.ETag)
                 throw new HttpError(412, "The item has been changed since it was read (ETag " + item.ETag + ").");
             return item;
         }
 
         // ---- reading ---------------------------------------------------------------------
 
-        Reply Get(Target target, Dictionary<string, string> query, string serviceRoot)
+        static Reply Feed(SiteList list, string filter, string serviceRoot)
         {
-            var expand = ParseExpand(query, target.Navigation != null ? users.Schema : target.List.Schema);
-            if (target.Key != null)
-            {
-                var item = target.List.Find(target.Key.Value);
-                if (item == null) throw new HttpError(404, "Resource not found for the segment '" + target.List.Schema.EntitySet + "(" + target.Key + ")'.");
-                SiteList list = target.List;
-                if (target.Navigation != null)
-                {
-                    item = Related(item, target.List.Schema.References.First(r => r.Navigation == target.Navigation));
-                    if (item == null) throw new HttpError(404, "Resource not found for the segment '" + target.Navigation + "'.");
-                    list = users;
-                }
-                var entry = Entry(list, item, expand, serviceRoot);
-                entry.Add(new XAttribute(XNamespace.Xml + "base", serviceRoot));
-                return new Reply { ContentType = "application/atom+xml;charset=utf-8", Body = Bytes(new XDocument(entry)), ETag = item.ETag };
-            }
-
-            IEnumerable<ListItem> items = target.List.Items;
-            string filter;
-            if (query.TryGetValue("$filter", out filter) && filter.Trim().Length > 0)
+            IEnumerable<ListItem> items = list.Items;
+            if (filter != null && filter.Trim().Length > 0)
             {
                 var condition = QueryExpression.ParseFilter(filter);
-                var reader = Reader(target.List.Schema);
-                items = items.Where(i => QueryExpression.IsTrue(condition.Evaluate(i, reader))).ToList();
+                items = items.Where(i => QueryExpression.IsTrue(condition.Evaluate(i, list.Schema))).ToList();
             }
-            string orderBy;
-            if (query.TryGetValue("$orderby", out orderBy) && orderBy.Trim().Length > 0)
-            {
-                var keys = QueryExpression.ParseOrderBy(orderBy);
-                var reader = Reader(target.List.Schema);
-                var sorted = items.ToList();
-                // List.Sort is not stable; the Id makes the order total.
-                sorted.Sort((a, b) =>
-                {
-                    foreach (var key in keys)
-                    {
-                        int c = QueryExpression.Compare(key.Key.Evaluate(a, reader), key.Key.Evaluate(b, reader));
-                        if (c != 0) return key.Value ? -c : c;
-                    }
-                    return a.Id.CompareTo(b.Id);
-                });
-                items = sorted;
-            }
-            var matched = items.ToList();
-            if (target.Count)
-                return new Reply
-                {
-                    ContentType = "text/plain;charset=utf-8",
-                    Body = Encoding.UTF8.GetBytes(matched.Count.ToString(CultureInfo.InvariantCulture)),
-                    Version = "2.0;",
-                };
-            IEnumerable<ListItem> page = matched;
-            int skip = NumberOption(query, "$skip"), top = NumberOption(query, "$top");
-            if (skip > 0) page = page.Skip(skip);
-            if (top >= 0) page = page.Take(top);
 
-            string entitySet = target.List.Schema.EntitySet;
+            string entitySet = list.Schema.EntitySet;
             var feed = new XElement(Atom + "feed",
                 new XAttribute(XNamespace.Xml + "base", serviceRoot),
                 new XAttribute(XNamespace.Xmlns + "d", D.NamespaceName),
@@ -347,78 +236,12 @@ namespace SharePointSite
                 new XElement(Atom + "id", serviceRoot + entitySet),
                 new XElement(Atom + "updated", AtomNow()),
                 new XElement(Atom + "link", new XAttribute("rel", "self"), new XAttribute("title", entitySet), new XAttribute("href", entitySet)));
-            var reply = new Reply { ContentType = "application/atom+xml;charset=utf-8" };
-            string inlineCount;
-            if (query.TryGetValue("$inlinecount", out inlineCount) && inlineCount == "allpages")
-            {
-                feed.Add(new XElement(M + "count", matched.Count));
-                reply.Version = "2.0;";
-            }
-            foreach (var item in page) feed.Add(Entry(target.List, item, expand, serviceRoot));
-            reply.Body = Bytes(new XDocument(feed));
-            return reply;
+            foreach (var item in items) feed.Add(Entry(list.Schema, item, serviceRoot));
+            return new Reply { ContentType = "application/atom+xml;charset=utf-8", Body = Bytes(new XDocument(feed)) };
         }
 
-        static int NumberOption(Dictionary<string, string> query, string name)
+        static XElement Entry(ListSchema schema, ListItem item, string serviceRoot)
         {
-            string text;
-            if (!query.TryGetValue(name, out text)) return name == "$top" ? -1 : 0;
-            int value;
-            if (!int.TryParse(text, NumberStyles.None, CultureInfo.InvariantCulture, out value))
-                throw new HttpError(400, "Bad value for " + name + ".");
-            return value;
-        }
-
-        /// <summary>$expand paths, e.g. "CreatedBy,ModifiedBy/CreatedBy", as a tree of navigations.</summary>
-        Dictionary<string, object> ParseExpand(Dictionary<string, string> query, ListSchema schema)
-        {
-            var tree = new Dictionary<string, object>(StringComparer.Ordinal);
-            string text;
-            if (!query.TryGetValue("$expand", out text)) return tree;
-            foreach (var path in text.Split(new[] { ',' }, StringSplitOptions.RemoveEmptyEntries))
-            {
-                var node = tree;
-                foreach (var segment in path.Trim().Split('/'))
-                {
-                    if (!schema.References.Any(r => r.Navigation == segment) && !users.Schema.References.Any(r => r.Navigation == segment))
-                        throw new HttpError(400, "No navigation property '" + segment + "' to expand.");
-                    object child;
-                    if (!node.TryGetValue(segment, out child)) node[segment] = child = new Dictionary<string, object>(StringComparer.Ordinal);
-                    node = (Dictionary<string, object>)child;
-                }
-            }
-            return tree;
-        }
-
-        ListItem Related(ListItem item, UserReference reference)
-        {
-            string id = item.Get(reference.KeyColumn);
-            return id == null ? null : users.Find(int.Parse(id, CultureInfo.InvariantCulture));
-        }
-
-        PropertyReader Reader(ListSchema schema)
-        {
-            return (item, path) =>
-            {
-                var currentSchema = schema;
-                var current = item;
-                for (int i = 0; i < path.Length - 1; i++)
-                {
-                    var reference = currentSchema.References.FirstOrDefault(r => r.Navigation == path[i]);
-                    if (reference == null) throw new QueryException("No navigation property '" + path[i] + "'.");
-                    current = Related(current, reference);
-                    currentSchema = users.Schema;
-                    if (current == null) return null;
-                }
-                var column = currentSchema.Find(path[path.Length - 1]);
-                if (column == null) throw new QueryException("No property '" + path[path.Length - 1] + "' on " + currentSchema.TypeName + ".");
-                return column.ToValue(current.Get(column.Name));
-            };
-        }
-
-        XElement Entry(SiteList list, ListItem item, Dictionary<string, object> expand, string serviceRoot)
-        {
-            var schema = list.Schema;
             string self = schema.EntitySet + "(" + item.Id.ToString(CultureInfo.InvariantCulture) + ")";
             string title = item.Get(schema.TitleColumn);
             var entry = new XElement(Atom + "entry",
@@ -430,22 +253,12 @@ namespace SharePointSite
                 new XElement(Atom + "updated", AtomTime(item.Get("Modified"))),
                 new XElement(Atom + "author", new XElement(Atom + "name")),
                 new XElement(Atom + "link", new XAttribute("rel", "edit"), new XAttribute("title", schema.TypeName), new XAttribute("href", self)));
-            foreach (var reference in schema.References)
-            {
-                var link = new XElement(Atom + "link",
-                    new XAttribute("rel", RelatedRel + reference.Navigation),
+            foreach (var navigation in ListSchema.UserLinks)
+                entry.Add(new XElement(Atom + "link",
+                    new XAttribute("rel", RelatedRel + navigation),
                     new XAttribute("type", "application/atom+xml;type=entry"),
-                    new XAttribute("title", reference.Navigation),
-                    new XAttribute("href", self + "/" + reference.Navigation));
-                object nested;
-                if (expand.TryGetValue(reference.Navigation, out nested))
-                {
-                    var related = Related(item, reference);
-                    link.Add(new XElement(M + "inline",
-                        related == null ? null : Entry(users, related, (Dictionary<string, object>)nested, serviceRoot)));
-                }
-                entry.Add(link);
-            }
+                    new XAttribute("title", navigation),
+                    new XAttribute("href", self + "/" + navigation)));
             entry.Add(new XElement(Atom + "category",
                 new XAttribute("term", TypeNamespace + schema.TypeName),
                 new XAttribute("scheme", SchemeUri)));
@@ -476,26 +289,14 @@ namespace SharePointSite
             return XmlConvert.ToString(offset);
         }
 
-        Reply ServiceDocument(string serviceRoot)
-        {
-            var doc = new XDocument(new XElement(App + "service",
-                new XAttribute(XNamespace.Xml + "base", serviceRoot),
-                new XAttribute(XNamespace.Xmlns + "atom", Atom.NamespaceName),
-                new XElement(App + "workspace",
-                    new XElement(Atom + "title", "Default"),
-                    lists.Keys.Select(name => new XElement(App + "collection",
-                        new XAttribute("href", name),
-                        new XElement(Atom + "title", name))))));
-            return new Reply { ContentType = "application/atomsvc+xml;charset=utf-8", Body = Bytes(doc) };
-        }
-
         // ---- writing ---------------------------------------------------------------------
 
         /// <summary>
-        /// The columns of an Atom entry sent by the client: the m:properties content, the atom:title
-        /// when the title column is not among them, and links to users (CreatedBy, ModifiedBy).
+        /// The columns of the Atom entry sent by the client (its content's m:properties, where it
+        /// writes every property of the item class); null values stay in the result, so that MERGE
+        /// clears those columns.
         /// </summary>
-        ListItem ReadEntry(HttpListenerRequest request, ListSchema schema)
+        static ListItem ReadEntry(HttpListenerRequest request, ListSchema schema)
         {
             XDocument doc;
             using (var reader = new StreamReader(request.InputStream, request.ContentEncoding ?? Encoding.UTF8))
@@ -504,45 +305,23 @@ namespace SharePointSite
                 if (text.Trim().Length == 0) throw new HttpError(400, "An Atom entry was expected in the request body.");
                 doc = XDocument.Parse(text);
             }
-            var entry = doc.Root;
-            if (entry == null || entry.Name != Atom + "entry") throw new HttpError(400, "An Atom entry was expected in the request body.");
+            var properties = doc.Root.Element(Atom + "content")?.Element(M + "properties")
+                ?? throw new HttpError(400, "An Atom entry with m:properties was expected in the request body.");
             var values = new ListItem();
-            var content = entry.Element(Atom + "content");
-            var properties = content != null ? content.Element(M + "properties") : entry.Element(M + "properties");
-            if (properties != null)
+            foreach (var element in properties.Elements())
             {
-                foreach (var element in properties.Elements())
-                {
-                    var column = schema.Find(element.Name.LocalName);
-                    if (column == null) throw new HttpError(400, "The list has no column '" + element.Name.LocalName + "'.");
-                    bool isNull = (string)element.Attribute(M + "null") == "true";
-                    values[column.Name] = isNull ? null : column.Normalize(element.Value);
-                }
+                var column = schema.Find(element.Name.LocalName);
+                if (column == null) throw new HttpError(400, "The list has no column '" + element.Name.LocalName + "'.");
+                bool isNull = (string)element.Attribute(M + "null") == "true";
+                values[column.Name] = isNull ? null : column.Normalize(element.Value);
             }
-            var title = entry.Element(Atom + "title");
-            if (title != null && !values.ContainsKey(schema.TitleColumn) && title.Value.Length > 0)
-                values[schema.TitleColumn] = title.Value;
-            foreach (var link in entry.Elements(Atom + "link"))
-            {
-                string rel = (string)link.Attribute("rel") ?? string.Empty;
-                if (!rel.StartsWith(RelatedRel, StringComparison.Ordinal)) continue;
-                var reference = schema.References.FirstOrDefault(r => r.Navigation == rel.Substring(RelatedRel.Length));
-                string href = (string)link.Attribute("href");
-                if (reference == null || href == null) continue;
-                int open = href.LastIndexOf('('), close = href.LastIndexOf(')');
-                int id;
-                if (open < 0 || close < open || !int.TryParse(href.Substring(open + 1, close - open - 1), NumberStyles.Integer, CultureInfo.InvariantCulture, out id) || users.Find(id) == null)
-                    throw new HttpError(400, "Bad link '" + href + "' for " + reference.Navigation + ".");
-                values[reference.KeyColumn] = id.ToString(CultureInfo.InvariantCulture);
-            }
-            // Null values stay in the dictionary so that MERGE clears those columns.
             return values;
         }
 
-        Reply Insert(SiteList list, ListItem values, string serviceRoot)
+        static Reply Insert(SiteList list, ListItem values, string serviceRoot)
         {
             var item = list.Add(values);
-            var entry = Entry(list, item, new Dictionary<string, object>(), serviceRoot);
+            var entry = Entry(list.Schema, item, serviceRoot);
             entry.Add(new XAttribute(XNamespace.Xml + "base", serviceRoot));
             return new Reply
             {
@@ -552,12 +331,6 @@ namespace SharePointSite
                 ETag = item.ETag,
                 Location = serviceRoot + list.Schema.EntitySet + "(" + item.Id.ToString(CultureInfo.InvariantCulture) + ")",
             };
-        }
-
-        static Reply Update(ListItem item, ListItem values, bool replace, SiteList list)
-        {
-            list.Update(item, values, replace);
-            return new Reply { Status = 204, ETag = item.ETag };
         }
     }
 }

@@ -53,15 +53,14 @@ namespace SharePointSite
             }
         }
 
-        /// <summary>The stored text as a value for $filter and $orderby.</summary>
+        /// <summary>The stored text as a value for $filter.</summary>
         public object ToValue(string text)
         {
             if (text == null) return null;
             switch (Kind)
             {
-                case EdmKind.Int32: return decimal.Parse(text, CultureInfo.InvariantCulture);
+                case EdmKind.Int32: return int.Parse(text, CultureInfo.InvariantCulture);
                 case EdmKind.Boolean: return text == "true";
-                case EdmKind.DateTime: return ParseDateTime(text);
                 default: return text;
             }
         }
@@ -77,14 +76,6 @@ namespace SharePointSite
         }
     }
 
-    /// <summary>A single-valued link from an item to a user (CreatedBy, ModifiedBy).</summary>
-    internal sealed class UserReference
-    {
-        public UserReference(string navigation, string keyColumn) { Navigation = navigation; KeyColumn = keyColumn; }
-        public string Navigation { get; }
-        public string KeyColumn { get; }
-    }
-
     /// <summary>The shape of one list as the client's proxy classes expect it.</summary>
     internal sealed class ListSchema
     {
@@ -94,7 +85,6 @@ namespace SharePointSite
         public string DefaultContentType;
         public string ContentTypeId;
         public Column[] Columns;
-        public UserReference[] References = UserReferences;
 
         /// <summary>Columns the site keeps itself; values sent by the client are ignored.</summary>
         public static readonly HashSet<string> SiteManaged = new HashSet<string>(StringComparer.Ordinal)
@@ -102,11 +92,8 @@ namespace SharePointSite
             "Id", "ContentTypeID", "Modified", "Created", "Owshiddenversion", "Version", "Path"
         };
 
-        public static readonly UserReference[] UserReferences =
-        {
-            new UserReference("CreatedBy", "CreatedById"),
-            new UserReference("ModifiedBy", "ModifiedById"),
-        };
+        /// <summary>The links from every item to its users (CreatedById, ModifiedById), written in each entry.</summary>
+        public static readonly string[] UserLinks = { "CreatedBy", "ModifiedBy" };
 
         public Column Find(string name)
         {
@@ -218,15 +205,14 @@ namespace SharePointSite
             return item;
         }
 
-        /// <summary>MERGE (replace = false) or PUT (replace = true) of the client's columns.</summary>
-        public void Update(ListItem item, ListItem values, bool replace)
+        /// <summary>MERGE: the client's columns replace the item's (null clears one).</summary>
+        public void Update(ListItem item, ListItem values)
         {
             foreach (var column in Schema.Columns)
             {
                 if (ListSchema.SiteManaged.Contains(column.Name)) continue;
                 string value;
                 if (values.TryGetValue(column.Name, out value)) item.Set(column.Name, value);
-                else if (replace) item.Set(column.Name, null);
             }
             int version = int.Parse(item.Get("Owshiddenversion") ?? "1", CultureInfo.InvariantCulture) + 1;
             item["Owshiddenversion"] = version.ToString(CultureInfo.InvariantCulture);
