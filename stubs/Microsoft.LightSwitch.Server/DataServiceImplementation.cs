@@ -92,12 +92,7 @@ namespace Microsoft.LightSwitch.ServerGenerated.Implementation
         IEntityImplementation IDataServiceImplementation.CreateEntityImplementation<T>() => CreateEntityImplementation<T>();
 
         IEnumerable IDataServiceImplementation.ExecuteQuery(string queryName, object[] parameters, IEnumerable<string> includes)
-        {
-            var method = GetType().GetMethod(queryName, BindingFlags.Instance | BindingFlags.Public)
-                ?? throw new InvalidOperationException(GetType().Name + " has no query " + queryName + ".");
-            try { return ((IEnumerable)method.Invoke(this, parameters)).Cast<object>().ToList(); }
-            catch (TargetInvocationException e) { throw e.InnerException; }
-        }
+            => GetQuery<object>(queryName, parameters).ToList();
 
         public abstract void SaveChanges(IEnumerable<IEntityImplementation> added, IEnumerable<IEntityImplementation> modified, IEnumerable<IEntityImplementation> deleted);
 

@@ -97,7 +97,6 @@ namespace Microsoft.LightSwitch.Runtime
             => new DataServiceQuery<T>(service, queryName, parameters, include == null ? includes : includes.Concat(new[] { include }).ToArray(),
                 transform == null ? op : q => op(transform(q)));
 
-        public string QueryName => queryName;
         public Type ElementType => typeof(T);
 
         public IEnumerable<T> Execute()
