@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Starts the program: PostgreSQL and the application's databases, a build when the sources are newer
-# than the shell, the team site stand-in (in the background, once), then the shell signed in as the
+# Starts the program: Mono where missing, PostgreSQL and the application's databases, a build when
+# the sources are newer than the shell, the team site stand-in (in the background, once), then the shell signed in as the
 # given user (see stubs/Shell/users.txt). The shell reads its commands from standard input.
 # Run as root. Usage: ./start.sh USER
 set -euo pipefail
@@ -10,6 +10,10 @@ out=$here/stubs/Shell/bin/Debug/net48
 site=$here/stubs/SharePointSite/bin/Debug/net48/SharePointSite.exe
 site_data=${SITE_DATA:-$HOME/.local/share/orders-app/site}
 
+if ! command -v mono >/dev/null 2>&1; then
+    apt-get update >&2
+    DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete >&2
+fi
 pg_ctlcluster 15 main status >/dev/null 2>&1 || pg_ctlcluster 15 main start >&2
 PGOPTIONS="-c client_min_messages=warning" "$here/setup-databases.sh" >&2
 
