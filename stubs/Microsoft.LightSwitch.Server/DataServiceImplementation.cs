@@ -16,6 +16,7 @@ using System.Linq.Expressions;
 using System.Reflection;
 using System.Xml;
 using Microsoft.LightSwitch.Internal;
+using Microsoft.LightSwitch.Runtime;
 
 namespace Microsoft.LightSwitch.ServerGenerated.Implementation
 {
@@ -134,38 +135,6 @@ namespace Microsoft.LightSwitch.ServerGenerated.Implementation
         {
             Track(added, deleted);
             PostgresStore.Save(ObjectContext, StoreConnectionString);
-        }
-    }
-
-    /// <summary>
-    /// Stored entities as a query that filters as the database does: a filter that meets a null
-    /// (in SQL a comparison with NULL, here a NullReferenceException) does not match the row.
-    /// </summary>
-    internal sealed class StoreQuery<T> : IOrderedQueryable<T>, IQueryProvider
-    {
-        internal StoreQuery(Expression expression) { Expression = expression; }
-        public Expression Expression { get; }
-        public Type ElementType => typeof(T);
-        public IQueryProvider Provider => this;
-        public IQueryable<TElement> CreateQuery<TElement>(Expression expression) => new StoreQuery<TElement>(expression);
-        public IQueryable CreateQuery(Expression expression) => ((IQueryProvider)new EnumerableQuery<T>(Expression)).CreateQuery(NullsDoNotMatch.Rewrite(expression));
-        public TResult Execute<TResult>(Expression expression) => ((IQueryProvider)new EnumerableQuery<T>(Expression)).Execute<TResult>(NullsDoNotMatch.Rewrite(expression));
-        public object Execute(Expression expression) => ((IQueryProvider)new EnumerableQuery<T>(Expression)).Execute(NullsDoNotMatch.Rewrite(expression));
-        public IEnumerator<T> GetEnumerator() => ((IEnumerable<T>)new EnumerableQuery<T>(NullsDoNotMatch.Rewrite(Expression))).GetEnumerator();
-        IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
-    }
-
-    sealed class NullsDoNotMatch : ExpressionVisitor
-    {
-        internal static Expression Rewrite(Expression expression) => new NullsDoNotMatch().Visit(expression);
-
-        protected override Expression VisitMethodCall(MethodCallExpression node)
-        {
-            node = (MethodCallExpression)base.VisitMethodCall(node);
-            if (node.Method.DeclaringType != typeof(Queryable) || node.Method.Name != "Where") return node;
-            var predicate = (LambdaExpression)((UnaryExpression)node.Arguments[1]).Operand;
-            var body = Expression.TryCatch(predicate.Body, Expression.Catch(typeof(NullReferenceException), Expression.Constant(false)));
-            return node.Update(null, new[] { node.Arguments[0], Expression.Quote(Expression.Lambda(predicate.Type, body, predicate.Parameters)) });
         }
     }
 

@@ -9,21 +9,6 @@ Imports Xunit
 ' through the RIA channel to the server.
 <Collection("Client")>
 Public Class ScreenTests
-    ''' <summary>Runs a Show method of the client Application (after closing the screens left open) and gives the screen it opens.</summary>
-    Private Shared Function Show(Of TScreen)(method As String, ParamArray args As Object()) As TScreen
-        For Each open In App.Details.ActiveScreens
-            open.Close(False)
-        Next
-        CallByName(App, method, CallType.Method, args)
-        Return CType(App.Details.ActiveScreens.Last(), TScreen)
-    End Function
-
-    Private Shared ReadOnly Property App As IClientApplication
-        Get
-            Return CType(Microsoft.LightSwitch.Framework.Base.ApplicationProvider.Current, IClientApplication)
-        End Get
-    End Property
-
     Private Shared Function Data(screen As IScreenObject) As LightSwitchApplication.ApplicationData
         Return CType(screen.Details.DataWorkspace, DataWorkspace).ApplicationData
     End Function
@@ -81,6 +66,33 @@ Public Class ScreenTests
         Assert.Equal({"Alfreds city"}, list.Orders.Select(Function(o) o.ShipCity))
         list.Customers.SelectedItem = list.Customers.Last()
         Assert.Equal({"Bond city"}, list.Orders.Select(Function(o) o.ShipCity))
+    End Sub
+
+    <Fact>
+    Public Sub SearchOrdersByCustomerCountry_ListsOrdersShippedToTheirCustomersCountry()
+        Reset("tester")
+        Dim data = New DataWorkspace().ApplicationData
+        For Each shipped In {"France", "USA", Nothing, "Germany"}
+            Dim order = data.OrderHeaders.AddNew()
+            order.Customer = data.Customers.AddNew()
+            order.Customer.CompanyName = "Alfreds"
+            order.Customer.ContactName = "Maria Anders"
+            order.Customer.Country = If(shipped = "USA", "USA", "France")
+            order.ShipCountry = shipped
+            order.ShipCity = shipped & " city"
+        Next
+        data.SaveChanges()
+
+        Dim screen = Show(Of SearchOrdersByCustomerCountry)("ShowSearchOrdersByCustomerCountry")
+        Assert.Equal({"France city", "USA city"}, screen.Orders.Select(Function(o) o.ShipCity).OrderBy(Function(c) c))
+    End Sub
+
+    <Fact>
+    Public Sub CustomerDetail_ShowsTheCustomerWithTheGivenId()
+        Reset("tester")
+        Dim customer = AddCustomer("Alfreds")
+        Assert.Equal("Alfreds", Show(Of CustomerDetail)("ShowCustomerDetail", customer.Id).Customer.CompanyName)
+        Assert.Null(Show(Of CustomerDetail)("ShowCustomerDetail", customer.Id + 1).Customer)
     End Sub
 
     <Fact>
