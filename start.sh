@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Starts the program: Mono where missing, PostgreSQL and the application's databases, a build when
-# the sources are newer than the shell, the team site stand-in (in the background, once), then the shell signed in as the
-# given user (see stubs/Shell/users.txt). The shell reads its commands from standard input.
+# the sources are newer than the shell, the team site stand-in (in the background, once), then the
+# shell signed in as the given user (see stubs/Shell/users.txt). The shell reads its commands from
+# standard input.
 # Run as root. Usage: ./start.sh USER
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
