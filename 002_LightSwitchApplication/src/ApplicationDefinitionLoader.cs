@@ -18,7 +18,7 @@ public class ApplicationDefinitionLoader : IApplicationDefinitionLoaderService
     public IEnumerable<Stream> LoadModelFragments()
     {
         var streams = new List<Stream>();
-        var document = XDocument.Load(AppDefinition);
+        var document = XDocument.Load(Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, AppDefinition));
         var stream = new MemoryStream();
         document.Save(stream);
         stream.Seek(0L, SeekOrigin.Begin);

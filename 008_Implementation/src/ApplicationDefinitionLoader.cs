@@ -13,7 +13,7 @@ public class ApplicationDefinitionLoader : IApplicationDefinitionLoaderService
     {
         List<Stream> fragments = new List<Stream>();
 
-        XDocument xDoc = XDocument.Load(AppDefinition);
+        XDocument xDoc = XDocument.Load(Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, AppDefinition));
         MemoryStream stream = new MemoryStream();
         xDoc.Save(stream);
         stream.Seek(0, SeekOrigin.Begin);

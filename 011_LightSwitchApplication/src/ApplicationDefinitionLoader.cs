@@ -20,7 +20,7 @@ public class ApplicationDefinitionLoader : IApplicationDefinitionLoaderService
     {
         List<Stream> appDefinitionModels = new List<Stream>();
         MemoryStream stream;
-        XDocument lsmlDoc = XDocument.Load(AppDefinition);
+        XDocument lsmlDoc = XDocument.Load(Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, AppDefinition));
         stream = new MemoryStream();
         lsmlDoc.Save(stream);
         stream.Seek(0, SeekOrigin.Begin);

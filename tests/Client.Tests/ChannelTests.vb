@@ -23,4 +23,17 @@ Public Class ChannelTests
         Assert.Equal("Alfreds", read.CompanyName)
         Assert.Equal(60D, read.OrderHeader.Single().Freight.Value)
     End Sub
+
+    <Fact>
+    Public Sub TheModelLoadsFromTheApplicationsFolderWhateverTheCurrentDirectory()
+        Dim current = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            ' The client's loader (the server has one of the same name).
+            Dim loader = Activator.CreateInstance(GetType(Implementation.ApplicationData).Assembly.GetType("ApplicationDefinitionLoader"))
+            Assert.Single(CType(loader, Microsoft.LightSwitch.Model.IApplicationDefinitionLoaderService).LoadModelFragments())
+        Finally
+            Environment.CurrentDirectory = current
+        End Try
+    End Sub
 End Class
