@@ -80,6 +80,7 @@ namespace LightSwitchApplication.Implementation
 
         private string _CompanyName;
 
+        [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string CompanyName
         {
             get
@@ -100,6 +101,7 @@ namespace LightSwitchApplication.Implementation
 
         private string _PhoneNumber;
 
+        [global::System.Runtime.Serialization.DataMemberAttribute()]
         public string PhoneNumber
         {
             get
