@@ -7,14 +7,12 @@ Public Partial Class OrderHeader
     ''' Same-day dates pass; only a required date before the order date is an error.
     ''' </summary>
     Private Sub RequiredDate_Validate(ByVal results As EntityValidationResultsBuilder)
-        'Fixing #15 : Add validations
         If (Me.RequiredDate < Me.OrderDate) Then
             results.AddPropertyError("Required date cannot be minor than the order date")
         End If
     End Sub
 
     Private Sub ShippedDate_Validate(ByVal results As EntityValidationResultsBuilder)
-        'Fixing #15 : Add validations
         If Me.ShippedDate < Me.OrderDate Then
             results.AddPropertyError("Shipped date cannot be minor than the order date")
         End If
@@ -30,7 +28,6 @@ Public Partial Class OrderHeader
     ''' Exactly 50 is rejected because the test is less than or equal; 50.01 passes.
     ''' </summary>
     Private Sub Freight_Validate(ByVal results As EntityValidationResultsBuilder)
-        'Fixing #18 : Add vaidations
         If Me.Freight <= 50 Then
             results.AddPropertyError("Freight cost is too low. Please fix")
         End If
