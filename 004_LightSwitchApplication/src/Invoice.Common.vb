@@ -193,6 +193,8 @@ Partial Public NotInheritable Class Invoice
     Private Sub TotalAmount_Compute(ByRef result As Decimal)
         If (Me.Taxes.HasValue = True) Then
             result = (Me.Amount + Me.Taxes.Value)
+        Else
+            result = Me.Amount
         End If
     End Sub
 

@@ -83,6 +83,7 @@ Public Class EntityRulesTests
         i.InvoiceDetails = "Two lines of the January order"
         Assert.Equal(0D, i.Amount)
         i.OrderHeader = order
+        Assert.Equal(140D, i.TotalAmount)
         i.Taxes = 14
         Assert.Equal(140D, i.Amount)
         Assert.Equal(154D, i.TotalAmount)
