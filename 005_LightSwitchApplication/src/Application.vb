@@ -33,8 +33,8 @@ Partial Public NotInheritable Class Application
     End Property
 
     ''' <summary>
-    ''' Gets the user the current request runs for: Name, HasPermission and AddPermissions are
-    ''' what the data services call on it.
+    ''' Gets the user the current request runs for: HasPermission is what the data services call
+    ''' on it.
     ''' </summary>
     <Global.System.CodeDom.Compiler.GeneratedCode("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")> _
     <Global.System.Diagnostics.DebuggerNonUserCode()> _

@@ -21,14 +21,13 @@ Public Class ApplicationDataService
         ' Use the passed customerId to return only Customer and its related OrderHeader
 
         query = (From ord In query
-                 Where ord.Customer.Id = CustomerId
+                 Where ord.Customer.Id = CustomerId AndAlso ord.OrderDetails.Any(Function(det) det.Product.Category = 3)
                  Order By ord.ShippedDate)
         query = (From ord In query
                  Take 20)
 
         query = (From ord In query
-                 From det In ord.OrderDetails
-                 Where ord.Customer.Id = CustomerId AndAlso det.Product.Category = 3
+                 Where ord.Customer.Id = CustomerId AndAlso ord.OrderDetails.Any(Function(det) det.Product.Category = 3)
                  Select ord)
     End Sub
 
@@ -37,9 +36,8 @@ Public Class ApplicationDataService
         ' Get the top five customers that have invoices,
         ' ordered by the total unit price of their order details.
         query = (From cust In query
-                 From det In cust.OrderHeader
-                 Where cust.Invoices.Count > 0
-                 Order By det.OrderDetails.Sum(Function(frmPrice) frmPrice.UnitPrice) Descending
+                 Where cust.Invoices.Count > 0 AndAlso cust.OrderHeader.Any()
+                 Order By cust.OrderHeader.Sum(Function(det) det.OrderDetails.Sum(Function(frmPrice) frmPrice.UnitPrice)) Descending
                  Select cust).Take(5)
     End Sub
 
@@ -153,9 +151,6 @@ Public Class ApplicationDataService
     Private Sub SaveChanges_Executing()
         ' This function gets called when you save from anywhere in the application.
         ' Add your code below to handle this save event.
-        If Application.Current.User.Name.ToLower() = "testuser" Then
-            Application.Current.User.AddPermissions("LightSwitchApplication:Can_Add_Customers")
-        End If
     End Sub
 
 End Class

@@ -124,7 +124,6 @@ namespace Microsoft.LightSwitch.Security
     {
         string Name { get; }
         bool HasPermission(string permissionId);
-        void AddPermissions(params string[] permissionIds);
     }
 
     /// <summary>Stand-in for the sign-in service: the user signed in to the running application.</summary>
@@ -143,8 +142,7 @@ namespace Microsoft.LightSwitch.Security
             readonly HashSet<string> granted;
             public SignedInUser(string name, IEnumerable<string> permissions) { Name = name; granted = new HashSet<string>(permissions ?? new string[0]); }
             public string Name { get; }
-            public bool HasPermission(string permissionId) { lock (granted) return granted.Contains(permissionId); }
-            public void AddPermissions(params string[] permissionIds) { lock (granted) granted.UnionWith(permissionIds); }
+            public bool HasPermission(string permissionId) => granted.Contains(permissionId);
             public override string ToString() => Name;
         }
     }

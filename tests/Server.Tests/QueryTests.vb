@@ -50,6 +50,7 @@ Public Class QueryTests
         Dim beverages = AddProduct("Chai", 3)
         Dim later = AddOrder(customer, shipped:=#7/1/2010#)
         AddDetail(later, beverages, 18D)
+        AddDetail(later, AddProduct("Chang", 3), 19D)
         AddDetail(AddOrder(customer), AddProduct("Tofu", 1), 23D)
         Dim earlier = AddOrder(customer, shipped:=#6/15/2010#)
         AddDetail(earlier, beverages, 18D)
@@ -67,6 +68,7 @@ Public Class QueryTests
             ids.Add(customer.Id)
             Dim order = AddOrder(customer)
             AddDetail(order, product, total)
+            If total = 600D Then AddDetail(AddOrder(customer), product, 550D)
             If total < 1000D Then Added(NewInvoice(order))
         Next
         Assert.Equal({ids(1), ids(3), ids(5), ids(2), ids(4)}, New ApplicationDataDomainService().MostActiveCustomers("").Select(Function(c) c.Id))

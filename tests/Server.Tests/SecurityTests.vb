@@ -5,7 +5,7 @@ Imports Microsoft.LightSwitch.Security
 Imports Xunit
 Imports P = LightSwitchApplication.Permissions
 
-' The permission checks of ApplicationDataService (005) and its SaveChanges_Executing grant.
+' The permission checks of ApplicationDataService (005).
 <Collection("Server")>
 Public Class SecurityTests
     <Fact>
@@ -57,11 +57,11 @@ Public Class SecurityTests
     End Sub
 
     <Fact>
-    Public Sub SavingAsTestuserGrantsAddCustomers()
+    Public Sub SavingAsTestuserGrantsNothing()
         Reset("tester")
         SignInWithout("TestUser", P.Can_Add_Customers)
-        AddCustomer("Alfreds")
-        Assert.Single(New ApplicationDataDomainService().Customers_All(""))
-        Assert.True(SignIn.User.HasPermission(P.Can_Add_Customers))
+        Assert.Throws(Of UnauthorizedAccessException)(Sub() AddCustomer("Alfreds"))
+        Assert.Empty(New ApplicationDataDomainService().Customers_All(""))
+        Assert.False(SignIn.User.HasPermission(P.Can_Add_Customers))
     End Sub
 End Class
