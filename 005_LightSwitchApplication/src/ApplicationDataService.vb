@@ -37,7 +37,7 @@ Public Class ApplicationDataService
         ' ordered by the total unit price of their order details.
         query = (From cust In query
                  Where cust.Invoices.Count > 0 AndAlso cust.OrderHeader.Any()
-                 Order By cust.OrderHeader.Sum(Function(det) det.OrderDetails.Sum(Function(frmPrice) frmPrice.UnitPrice)) Descending
+                 Order By cust.OrderHeader.Sum(Function(ord) ord.OrderDetails.Sum(Function(det) det.UnitPrice)) Descending
                  Select cust).Take(5)
     End Sub
 
