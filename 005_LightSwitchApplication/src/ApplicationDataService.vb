@@ -25,10 +25,6 @@ Public Class ApplicationDataService
                  Order By ord.ShippedDate)
         query = (From ord In query
                  Take 20)
-
-        query = (From ord In query
-                 Where ord.Customer.Id = CustomerId AndAlso ord.OrderDetails.Any(Function(det) det.Product.Category = 3)
-                 Select ord)
     End Sub
 
     Private Sub MostActiveCustomers_PreprocessQuery(ByRef query As System.Linq.IQueryable(Of Customer))
